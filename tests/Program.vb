@@ -1,0 +1,52 @@
+Imports System.Data.Odbc
+Imports WindowsApplication1
+
+' The forms share one main window, one working folder and one message loop: run one test at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the program's part the tests go through: a working folder laid out by stubs/layout.sh
+''' (the stand-in database with its sample) and the main window as the program makes it.
+''' </summary>
+Public Module Program
+
+    ''' <summary>Lays out a new working folder, makes it current and opens a new main window on it.</summary>
+    Public Function StartMain() As frmMain
+        Dim stubs As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(stubs, "stubs", "layout.sh"))
+            stubs = Path.GetDirectoryName(stubs.TrimEnd("/"c))
+        Loop
+        Dim work As String = Path.Combine(Path.GetTempPath(), "swmm_agro_" & Guid.NewGuid().ToString("N"))
+        Dim layout As Process = Process.Start(New ProcessStartInfo("sh", "'" & Path.Combine(stubs, "stubs", "layout.sh") & "' '" & work & "'") With {.UseShellExecute = False})
+        layout.WaitForExit()
+        Assert.Equal(0, layout.ExitCode)
+        Environment.CurrentDirectory = work
+
+        If WindowsApplication1.My.MyProject.Forms.frmMain.cnApp IsNot Nothing Then
+            WindowsApplication1.My.MyProject.Forms.frmMain.cnApp.Close()
+        End If
+        WindowsApplication1.My.MyProject.Forms.frmMain = Nothing
+        Dim main As frmMain = WindowsApplication1.My.MyProject.Forms.frmMain
+        main.Show()
+        Return main
+    End Function
+
+    ''' <summary>Answers the next modal window (a dialog, MsgBox or InputBox) once it is open.</summary>
+    Public Sub Answer(ByVal handler As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
+                                   If dialog IsNot Nothing Then
+                                       timer.Stop()
+                                       handler(dialog)
+                                   End If
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>Reads one value from the stand-in database of the current working folder.</summary>
+    Public Function Query(ByVal sql As String) As Object
+        Dim cmd As New OdbcCommand(sql, WindowsApplication1.My.MyProject.Forms.frmMain.cnApp)
+        Return cmd.ExecuteScalar()
+    End Function
+End Module
