@@ -38,6 +38,7 @@ Partial Class frmMain
         Me.Label5 = New System.Windows.Forms.Label()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WriteNonZeroPrecipFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PesticideUseSiteAreasTreatedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -167,10 +168,16 @@ Partial Class frmMain
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WriteNonZeroPrecipFileToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(40, 22)
         Me.FileToolStripMenuItem.Text = "File"
+        '
+        'WriteNonZeroPrecipFileToolStripMenuItem
+        '
+        Me.WriteNonZeroPrecipFileToolStripMenuItem.Name = "WriteNonZeroPrecipFileToolStripMenuItem"
+        Me.WriteNonZeroPrecipFileToolStripMenuItem.Size = New System.Drawing.Size(244, 22)
+        Me.WriteNonZeroPrecipFileToolStripMenuItem.Text = "Write Non-Zero Precip File"
         '
         'ExitToolStripMenuItem
         '
@@ -293,6 +300,7 @@ Partial Class frmMain
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WriteNonZeroPrecipFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PesticidePropertiesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

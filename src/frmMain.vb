@@ -317,7 +317,7 @@ Public Class frmMain
 
     End Sub
 
-    Private Sub WriteNonZeroPrecipFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WriteNonZeroPrecipFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WriteNonZeroPrecipFileToolStripMenuItem.Click
         'Launch form with utilities for splitting Weather Station Precip files
         frmUtilitiesForm = New frmUtilities
         frmUtilitiesForm.ShowDialog()

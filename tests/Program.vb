@@ -1,4 +1,5 @@
 Imports System.Data.Odbc
+Imports System.Reflection
 Imports WindowsApplication1
 
 ' The forms share one main window, one working folder and one message loop: run one test at a time.
@@ -42,6 +43,16 @@ Public Module Program
                                    End If
                                End Sub
         timer.Start()
+    End Sub
+
+    ''' <summary>The text of a MsgBox, as Mono's message box keeps it.</summary>
+    Public Function MessageText(ByVal box As Form) As String
+        Return box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
+    End Function
+
+    ''' <summary>Clicks the button of a modal window whose caption, without its access key, is given.</summary>
+    Public Sub Press(ByVal dialog As Form, ByVal caption As String)
+        dialog.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = caption).PerformClick()
     End Sub
 
     ''' <summary>Reads one value from the stand-in database of the current working folder.</summary>
