@@ -124,7 +124,7 @@ Public Class frmPestEdit
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
         ' Captured before AddNew, because AddNew moves Current to the new row.
         Dim rowView As DataRowView = bsChem.Current
-        bsChem.AddNew()
+        bsChem.Position = bsChem.IndexOf(bsChem.AddNew())
 
 
 

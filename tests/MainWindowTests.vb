@@ -17,8 +17,8 @@ Public Class MainWindowTests
         Assert.Equal({"Default Applications"}, main.lstPestApps.Items.Cast(Of String)())
         main.lstPestApps.SelectedIndex = 0
         main.lstPestProps.SelectedIndex = 0
-        Answer(Sub(dialog) dialog.DialogResult = DialogResult.OK)
-        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.txtOutputFolder, {EventArgs.Empty})
+        Answer(Sub() GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.txtOutputFolder, {EventArgs.Empty}),
+               Sub(dialog) dialog.DialogResult = DialogResult.OK)
         Assert.Equal("C:\Models\SWMM_AGRO\Runs", main.txtOutputFolder.Text)
         Assert.False(main.cmdRun.Enabled)
         main.txtSuffix.Text = "p1"
@@ -35,17 +35,17 @@ Public Class MainWindowTests
         File.WriteAllLines(Path.Combine(folder, "StationA.txt"), {"STA 1961 1 1 0 0.00", "STA 1961 1 1 1 0.12", "STA 1961 1 1 2 0"})
         File.WriteAllLines(Path.Combine(folder, "StationB.txt"), {"STB 1961 1 1 0 0.3", "STB 1961 1 1 1 -1"})
         Dim done As String = Nothing
-        Answer(Sub(dialog)
+        Answer(AddressOf main.WriteNonZeroPrecipFileToolStripMenuItem.PerformClick,
+               Sub(dialog)
                    Dim utilities As frmUtilities = dialog
                    utilities.txtInFolder.Text = folder
-                   Answer(Sub(box)
+                   Answer(AddressOf utilities.cmdRun.PerformClick,
+                          Sub(box)
                               done = MessageText(box)
                               box.Close()
                           End Sub)
-                   utilities.cmdRun.PerformClick()
                    utilities.Close()
                End Sub)
-        main.WriteNonZeroPrecipFileToolStripMenuItem.PerformClick()
         Assert.Equal("Done!", done)
         Assert.Equal({"STA 1961 1 1 1 0.12"}, File.ReadAllLines(Path.Combine(folder, "StationA.txt")))
         Assert.Equal({"STB 1961 1 1 0 0.3"}, File.ReadAllLines(Path.Combine(folder, "StationB.txt")))
@@ -88,12 +88,12 @@ Public Class MainWindowTests
     Public Sub HelpAboutShowsVersion()
         Dim main As frmMain = StartMain()
         Dim shown As String = Nothing
-        Answer(Sub(dialog)
+        Answer(AddressOf main.AboutSWMMAGROToolStripMenuItem.PerformClick,
+               Sub(dialog)
                    Dim about As frmAbout = dialog
                    shown = about.lblVersion.Text
                    about.cmdOK.PerformClick()
                End Sub)
-        main.AboutSWMMAGROToolStripMenuItem.PerformClick()
         Assert.Equal("Version " & GetType(frmMain).Assembly.GetName().Version.ToString(), shown)
         Assert.False(main.frmAboutForm.Visible)
     End Sub
@@ -102,12 +102,12 @@ Public Class MainWindowTests
     Public Sub HelpUserManualShowsGuide()
         Dim main As frmMain = StartMain()
         Dim guide As String = Nothing
-        Answer(Sub(dialog)
+        Answer(AddressOf main.UserManualToolStripMenuItem.PerformClick,
+               Sub(dialog)
                    Dim help As frmHelp = dialog
                    guide = help.txtGuide.Text
                    help.cmdClose.PerformClick()
                End Sub)
-        main.UserManualToolStripMenuItem.PerformClick()
         Assert.Contains("Edit > Pesticide Properties", guide)
         Assert.Contains("Edit > Residential Scenarios", guide)
         Assert.Contains("Edit > Pesticide Application Time Series", guide)

@@ -32,17 +32,36 @@ Public Module Program
         Return main
     End Function
 
-    ''' <summary>Answers the next modal window (a dialog, MsgBox or InputBox) once it is open.</summary>
-    Public Sub Answer(ByVal handler As Action(Of Form))
+    ''' <summary>
+    ''' Runs open, answering the modal window (a dialog, MsgBox or InputBox) that it opens with
+    ''' handler. A failure inside handler closes that window and is thrown here.
+    ''' </summary>
+    Public Sub Answer(ByVal open As Action, ByVal handler As Action(Of Form))
+        Dim failure As Exception = Nothing
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    Dim dialog As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
-                                   If dialog IsNot Nothing Then
-                                       timer.Stop()
+                                   If dialog Is Nothing Then Return
+                                   timer.Stop()
+                                   Try
                                        handler(dialog)
-                                   End If
+                                   Catch ex As Exception
+                                       failure = ex
+                                       dialog.Close()
+                                   End Try
                                End Sub
         timer.Start()
+        open()
+        timer.Dispose()
+        If failure IsNot Nothing Then Throw New InvalidOperationException(failure.Message, failure)
+    End Sub
+
+    ''' <summary>Types text into a bound box as a person would, the binding taking it on leaving.</summary>
+    Public Sub TypeInto(ByVal box As Control, ByVal text As String)
+        box.Text = text
+        For Each binding As Binding In box.DataBindings
+            binding.WriteValue()
+        Next
     End Sub
 
     ''' <summary>The text of a MsgBox, as Mono's message box keeps it.</summary>

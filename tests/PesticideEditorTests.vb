@@ -1,0 +1,80 @@
+Imports WindowsApplication1
+
+Public Class PesticideEditorTests
+
+    ''' <summary>Opens Edit > Pesticide Properties from the main window and works it with handler.</summary>
+    Private Sub EditPesticides(ByVal main As frmMain, ByVal handler As Action(Of frmPestEdit))
+        Answer(AddressOf main.PesticidePropertiesToolStripMenuItem.PerformClick,
+               Sub(dialog)
+                   handler(dialog)
+                   dialog.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FieldsFollowTheSelectedPesticide()
+        Dim main As frmMain = StartMain()
+        EditPesticides(main, Sub(form)
+                                 Assert.Equal({"Bifenthrin", "Permethrin"}, form.lstChemName.Items.Cast(Of DataRowView)().Select(Function(r) r("ChemName")))
+                                 form.lstChemName.SelectedIndex = 1
+                                 Assert.Equal("2", form.txtChemID.Text)
+                                 Assert.Equal("391.3", form.txtMass.Text)
+                                 Assert.Equal("0.6", form.txtD_p.Text)
+                             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SavedEditIsWrittenOnCloseAndKeepsFractions()
+        Dim main As frmMain = StartMain()
+        EditPesticides(main, Sub(form)
+                                 form.cmdEdit.PerformClick()
+                                 TypeInto(form.txtKoc, "5000")
+                                 form.cmdSave.PerformClick()
+                             End Sub)
+        Assert.Equal(5000.0, Query("SELECT Koc FROM tblChemical WHERE ChemID = 1"))
+        Assert.Equal(0.4, Query("SELECT D_p FROM tblChemical WHERE ChemID = 1"))
+        Assert.Equal(3.5, Query("SELECT Kp_p FROM tblChemical WHERE ChemID = 1"))
+        Assert.Equal(1.5, Query("SELECT s_p FROM tblChemical WHERE ChemID = 1"))
+        Assert.Equal(5000.0, main.tbChems.Select("ChemID = 1")(0)("Koc"))
+    End Sub
+
+    <Fact>
+    Public Sub CancelledEditIsDropped()
+        Dim main As frmMain = StartMain()
+        EditPesticides(main, Sub(form)
+                                 form.cmdEdit.PerformClick()
+                                 TypeInto(form.txtKoc, "5000")
+                                 form.cmdCancel.PerformClick()
+                                 Assert.Equal("236610", form.txtKoc.Text)
+                             End Sub)
+        Assert.Equal(236610.0, Query("SELECT Koc FROM tblChemical WHERE ChemID = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub AddCopiesTheCurrentPesticideUnderTheTypedName()
+        Dim main As frmMain = StartMain()
+        EditPesticides(main, Sub(form)
+                                 form.lstChemName.SelectedIndex = 1
+                                 Answer(AddressOf form.cmdAdd.PerformClick,
+                                        Sub(box)
+                                            box.Controls.OfType(Of TextBox)().Single().Text = "Cypermethrin"
+                                            Press(box, "OK")
+                                        End Sub)
+                             End Sub)
+        Assert.Equal({"Bifenthrin", "Permethrin", "Cypermethrin"}, main.lstPestProps.Items.Cast(Of String)())
+        Assert.Equal(3, Query("SELECT ChemID FROM tblChemical WHERE ChemName = 'Cypermethrin'"))
+        Assert.Equal(100000.0, Query("SELECT Koc FROM tblChemical WHERE ChemName = 'Cypermethrin'"))
+        Assert.Equal(0.6, Query("SELECT D_p FROM tblChemical WHERE ChemName = 'Cypermethrin'"))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAnsweredYesRemovesThePesticide()
+        Dim main As frmMain = StartMain()
+        EditPesticides(main, Sub(form)
+                                 form.lstChemName.SelectedIndex = 0
+                                 Answer(AddressOf form.cmdDel.PerformClick, Sub(box) Press(box, "Yes"))
+                             End Sub)
+        Assert.Equal({"Permethrin"}, main.lstPestProps.Items.Cast(Of String)())
+        Assert.Equal(0, Query("SELECT COUNT(*) FROM tblChemical WHERE ChemName = 'Bifenthrin'"))
+    End Sub
+End Class
