@@ -33,16 +33,19 @@ Public Module Program
     End Function
 
     ''' <summary>
-    ''' Runs open, answering the modal window (a dialog, MsgBox or InputBox) that it opens with
-    ''' handler. A failure inside handler closes that window and is thrown here.
+    ''' Runs open, answering with handler each of the count modal windows (a dialog, MsgBox or
+    ''' InputBox) that it opens one after another. A failure inside handler closes that window and
+    ''' is thrown here.
     ''' </summary>
-    Public Sub Answer(ByVal open As Action, ByVal handler As Action(Of Form))
+    Public Sub Answer(ByVal open As Action, ByVal handler As Action(Of Form), Optional ByVal count As Integer = 1)
         Dim failure As Exception = Nothing
+        Dim answered As New List(Of Form)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    Dim dialog As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
-                                   If dialog Is Nothing Then Return
-                                   timer.Stop()
+                                   If dialog Is Nothing OrElse answered.Contains(dialog) Then Return
+                                   answered.Add(dialog)
+                                   If answered.Count = count Then timer.Stop()
                                    Try
                                        handler(dialog)
                                    Catch ex As Exception
