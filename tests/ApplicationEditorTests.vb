@@ -28,6 +28,11 @@ Public Class ApplicationEditorTests
                              Assert.Equal("9", form.txtAppHr.Text)
                              Assert.Equal("6/1", form.txtDate2.Text)
                              Assert.True(form.cmdEdit.Enabled)
+                             ' A default application scenario can be copied, not edited or deleted.
+                             form.lstPestApps.SelectedItem = "Default Applications"
+                             Assert.False(form.cmdEdit.Enabled)
+                             Assert.False(form.cmdDel.Enabled)
+                             Assert.True(form.cmdAdd.Enabled)
                          End Sub)
     End Sub
 
@@ -76,6 +81,26 @@ Public Class ApplicationEditorTests
         Assert.False(File.Exists("C:/Models/SWMM_AGRO/Applications/Sample/Pest_LN.dat"))
         Dim backup As String = Directory.GetDirectories("C:/Models/SWMM_AGRO/Applications/Sample", "Backup_*").Single()
         Assert.True(File.Exists(Path.Combine(backup, "Pest_LN.dat")))
+    End Sub
+
+    <Fact>
+    Public Sub EditOfCreatedSeriesAnsweredNoKeepsItsFilesAndStaysReadOnly()
+        Dim main As frmMain = StartMain()
+        File.WriteAllText("C:/Models/SWMM_AGRO/Applications/Sample/Pest_LN.dat", "; Pesticide apps")
+        Dim advice As String = Nothing
+        EditApplications(main, "Sample Residential", "Sample Applications",
+                         Sub(form)
+                             Answer(AddressOf form.cmdEdit.PerformClick,
+                                    Sub(box)
+                                        advice = MessageText(box)
+                                        Press(box, If(box.Controls.OfType(Of Button)().Count() = 2, "No", "OK"))
+                                    End Sub, 2)
+                             Assert.False(form.cmdSave.Enabled)
+                             Assert.True(form.txtAppRate.ReadOnly)
+                         End Sub)
+        Assert.StartsWith("OK, please add a new Pesticide Application Inputs Scenario", advice)
+        Assert.True(File.Exists("C:/Models/SWMM_AGRO/Applications/Sample/Pest_LN.dat"))
+        Assert.Empty(Directory.GetDirectories("C:/Models/SWMM_AGRO/Applications/Sample"))
     End Sub
 
     <Fact>
