@@ -4,14 +4,12 @@ Public Class ApplicationEditorTests
 
     ''' <summary>Opens Edit > Pesticide Application Time Series, picks scenario and application, and works it with handler.</summary>
     Private Sub EditApplications(ByVal main As frmMain, ByVal scenario As String, ByVal application As String, ByVal handler As Action(Of frmAppScenarioEdit))
-        Answer(AddressOf main.PesticideApplicationTimeSeriesToolStripMenuItem.PerformClick,
-               Sub(dialog)
-                   Dim form As frmAppScenarioEdit = dialog
-                   form.lstScenarios.SelectedItem = scenario
-                   form.lstPestApps.SelectedItem = application
-                   handler(form)
-                   dialog.Close()
-               End Sub)
+        Edit(Of frmAppScenarioEdit)(main.PesticideApplicationTimeSeriesToolStripMenuItem,
+                                    Sub(form)
+                                        form.lstScenarios.SelectedItem = scenario
+                                        form.lstPestApps.SelectedItem = application
+                                        handler(form)
+                                    End Sub)
     End Sub
 
     <Fact>

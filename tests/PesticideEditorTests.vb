@@ -2,19 +2,11 @@ Imports WindowsApplication1
 
 Public Class PesticideEditorTests
 
-    ''' <summary>Opens Edit > Pesticide Properties from the main window and works it with handler.</summary>
-    Private Sub EditPesticides(ByVal main As frmMain, ByVal handler As Action(Of frmPestEdit))
-        Answer(AddressOf main.PesticidePropertiesToolStripMenuItem.PerformClick,
-               Sub(dialog)
-                   handler(dialog)
-                   dialog.Close()
-               End Sub)
-    End Sub
-
     <Fact>
     Public Sub FieldsFollowTheSelectedPesticide()
         Dim main As frmMain = StartMain()
-        EditPesticides(main, Sub(form)
+        Edit(Of frmPestEdit)(main.PesticidePropertiesToolStripMenuItem,
+                             Sub(form)
                                  Assert.Equal({"Bifenthrin", "Permethrin"}, form.lstChemName.Items.Cast(Of DataRowView)().Select(Function(r) r("ChemName")))
                                  form.lstChemName.SelectedIndex = 1
                                  Assert.Equal("2", form.txtChemID.Text)
@@ -26,7 +18,8 @@ Public Class PesticideEditorTests
     <Fact>
     Public Sub SavedEditIsWrittenOnCloseAndKeepsFractions()
         Dim main As frmMain = StartMain()
-        EditPesticides(main, Sub(form)
+        Edit(Of frmPestEdit)(main.PesticidePropertiesToolStripMenuItem,
+                             Sub(form)
                                  form.cmdEdit.PerformClick()
                                  TypeInto(form.txtKoc, "5000")
                                  form.cmdSave.PerformClick()
@@ -41,7 +34,8 @@ Public Class PesticideEditorTests
     <Fact>
     Public Sub CancelledEditIsDropped()
         Dim main As frmMain = StartMain()
-        EditPesticides(main, Sub(form)
+        Edit(Of frmPestEdit)(main.PesticidePropertiesToolStripMenuItem,
+                             Sub(form)
                                  form.cmdEdit.PerformClick()
                                  TypeInto(form.txtKoc, "5000")
                                  form.cmdCancel.PerformClick()
@@ -53,7 +47,8 @@ Public Class PesticideEditorTests
     <Fact>
     Public Sub AddCopiesTheCurrentPesticideUnderTheTypedName()
         Dim main As frmMain = StartMain()
-        EditPesticides(main, Sub(form)
+        Edit(Of frmPestEdit)(main.PesticidePropertiesToolStripMenuItem,
+                             Sub(form)
                                  form.lstChemName.SelectedIndex = 1
                                  Answer(AddressOf form.cmdAdd.PerformClick,
                                         Sub(box)
@@ -70,7 +65,8 @@ Public Class PesticideEditorTests
     <Fact>
     Public Sub DeleteAnsweredYesRemovesThePesticide()
         Dim main As frmMain = StartMain()
-        EditPesticides(main, Sub(form)
+        Edit(Of frmPestEdit)(main.PesticidePropertiesToolStripMenuItem,
+                             Sub(form)
                                  form.lstChemName.SelectedIndex = 0
                                  Answer(AddressOf form.cmdDel.PerformClick, Sub(box) Press(box, "Yes"))
                              End Sub)

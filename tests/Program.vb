@@ -59,6 +59,15 @@ Public Module Program
         If failure IsNot Nothing Then Throw New InvalidOperationException(failure.Message, failure)
     End Sub
 
+    ''' <summary>Opens an Edit window from the main window's menu item, works it with handler and closes it.</summary>
+    Public Sub Edit(Of T As Form)(ByVal item As ToolStripMenuItem, ByVal handler As Action(Of T))
+        Answer(AddressOf item.PerformClick,
+               Sub(dialog)
+                   handler(dialog)
+                   dialog.Close()
+               End Sub)
+    End Sub
+
     ''' <summary>Types text into a bound box as a person would, the binding taking it on leaving.</summary>
     Public Sub TypeInto(ByVal box As Control, ByVal text As String)
         box.Text = text

@@ -2,19 +2,11 @@ Imports WindowsApplication1
 
 Public Class ScenarioEditorTests
 
-    ''' <summary>Opens Edit > Residential Scenarios from the main window and works it with handler.</summary>
-    Private Sub EditScenarios(ByVal main As frmMain, ByVal handler As Action(Of frmScenarioEdit))
-        Answer(AddressOf main.PesticideUseSiteAreasTreatedToolStripMenuItem.PerformClick,
-               Sub(dialog)
-                   handler(dialog)
-                   dialog.Close()
-               End Sub)
-    End Sub
-
     <Fact>
     Public Sub PickingAScenarioShowsItsSettings()
         Dim main As frmMain = StartMain()
-        EditScenarios(main, Sub(form)
+        Edit(Of frmScenarioEdit)(main.PesticideUseSiteAreasTreatedToolStripMenuItem,
+                            Sub(form)
                                 form.lstScenarios.SelectedIndex = 1
                                 Assert.Equal("SampleResidential.inp", form.txtScenarioFile.Text)
                                 Assert.Equal("C:\Models\SWMM_AGRO\Scenarios", form.txtScenarioLocation.Text)
@@ -32,7 +24,8 @@ Public Class ScenarioEditorTests
     <Fact>
     Public Sub SavedEditIsStoredAndCancelRestores()
         Dim main As frmMain = StartMain()
-        EditScenarios(main, Sub(form)
+        Edit(Of frmScenarioEdit)(main.PesticideUseSiteAreasTreatedToolStripMenuItem,
+                            Sub(form)
                                 form.lstScenarios.SelectedIndex = 1
                                 form.cmdEdit.PerformClick()
                                 form.radNoIrr.Checked = True
@@ -60,7 +53,8 @@ Public Class ScenarioEditorTests
     <Fact>
     Public Sub SaveResetsScenarioCreated()
         Dim main As frmMain = StartMain()
-        EditScenarios(main, Sub(form)
+        Edit(Of frmScenarioEdit)(main.PesticideUseSiteAreasTreatedToolStripMenuItem,
+                            Sub(form)
                                 form.lstScenarios.SelectedIndex = 1
                                 Query("UPDATE tblScenarios SET Scenario_Created = 1 WHERE ScenarioID = 2")
                                 form.cmdEdit.PerformClick()
@@ -73,7 +67,8 @@ Public Class ScenarioEditorTests
     <Fact>
     Public Sub AddNewCopiesScenarioFileAndRows()
         Dim main As frmMain = StartMain()
-        EditScenarios(main, Sub(form)
+        Edit(Of frmScenarioEdit)(main.PesticideUseSiteAreasTreatedToolStripMenuItem,
+                            Sub(form)
                                 form.lstScenarios.SelectedIndex = 0
                                 Answer(AddressOf form.cmdAdd.PerformClick,
                                        Sub(box)
@@ -94,7 +89,8 @@ Public Class ScenarioEditorTests
     <Fact>
     Public Sub AddNewWithoutANameWritesNothing()
         Dim main As frmMain = StartMain()
-        EditScenarios(main, Sub(form)
+        Edit(Of frmScenarioEdit)(main.PesticideUseSiteAreasTreatedToolStripMenuItem,
+                            Sub(form)
                                 form.lstScenarios.SelectedIndex = 0
                                 Answer(AddressOf form.cmdAdd.PerformClick, Sub(box) Press(box, "Cancel"))
                             End Sub)
@@ -106,7 +102,8 @@ Public Class ScenarioEditorTests
     Public Sub DeleteRemovesScenarioRowsAndCreatedFile()
         Dim main As frmMain = StartMain()
         Query("UPDATE tblScenarios SET Scenario_Created = 1 WHERE ScenarioID = 2")
-        EditScenarios(main, Sub(form)
+        Edit(Of frmScenarioEdit)(main.PesticideUseSiteAreasTreatedToolStripMenuItem,
+                            Sub(form)
                                 form.lstScenarios.SelectedIndex = 1
                                 Answer(AddressOf form.cmdDel.PerformClick, Sub(box) Press(box, "Yes"))
                                 Assert.Equal({"Default Residential"}, form.lstScenarios.Items.Cast(Of String)())
@@ -122,7 +119,8 @@ Public Class ScenarioEditorTests
     Public Sub DeleteRefusesADefaultScenario()
         Dim main As frmMain = StartMain()
         Dim refusal As String = Nothing
-        EditScenarios(main, Sub(form)
+        Edit(Of frmScenarioEdit)(main.PesticideUseSiteAreasTreatedToolStripMenuItem,
+                            Sub(form)
                                 form.lstScenarios.SelectedIndex = 0
                                 Assert.False(form.cmdDel.Enabled)
                                 ' Delete is off for a default scenario; its handler refuses one as well.
@@ -140,7 +138,8 @@ Public Class ScenarioEditorTests
     Public Sub CreateScenarioFileWritesRaingagesAndLoadings()
         Dim main As frmMain = StartMain()
         Dim done As String = Nothing
-        EditScenarios(main, Sub(form)
+        Edit(Of frmScenarioEdit)(main.PesticideUseSiteAreasTreatedToolStripMenuItem,
+                            Sub(form)
                                 form.lstScenarios.SelectedIndex = 1
                                 form.lstUseSite.SelectedIndex = 0
                                 Answer(AddressOf form.cmdCreateScenario.PerformClick,
