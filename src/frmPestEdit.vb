@@ -122,7 +122,7 @@ Public Class frmPestEdit
     End Sub
 
     Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
-        ' Captured before AddNew, because AddNew moves Current to the new row.
+        ' Captured before AddNew, because the new row is then made the current one.
         Dim rowView As DataRowView = bsChem.Current
         bsChem.Position = bsChem.IndexOf(bsChem.AddNew())
 
