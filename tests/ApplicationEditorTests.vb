@@ -128,8 +128,7 @@ Public Class ApplicationEditorTests
                              Answer(AddressOf form.cmdAdd.PerformClick,
                                     Sub(dialog)
                                         If dialog.Controls.OfType(Of TextBox)().Any() Then
-                                            dialog.Controls.OfType(Of TextBox)().Single().Text = "Copied Applications"
-                                            Press(dialog, "OK")
+                                            TypeAnswer(dialog, "Copied Applications")
                                         Else
                                             form.FolderBrowserDialog1.SelectedPath = folder
                                             dialog.DialogResult = DialogResult.OK

@@ -50,11 +50,7 @@ Public Class PesticideEditorTests
         Edit(Of frmPestEdit)(main.PesticidePropertiesToolStripMenuItem,
                              Sub(form)
                                  form.lstChemName.SelectedIndex = 1
-                                 Answer(AddressOf form.cmdAdd.PerformClick,
-                                        Sub(box)
-                                            box.Controls.OfType(Of TextBox)().Single().Text = "Cypermethrin"
-                                            Press(box, "OK")
-                                        End Sub)
+                                 Answer(AddressOf form.cmdAdd.PerformClick, Sub(box) TypeAnswer(box, "Cypermethrin"))
                              End Sub)
         Assert.Equal({"Bifenthrin", "Permethrin", "Cypermethrin"}, main.lstPestProps.Items.Cast(Of String)())
         Assert.Equal(3, Query("SELECT ChemID FROM tblChemical WHERE ChemName = 'Cypermethrin'"))

@@ -86,6 +86,12 @@ Public Module Program
         dialog.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = caption).PerformClick()
     End Sub
 
+    ''' <summary>Types text into an InputBox and presses OK.</summary>
+    Public Sub TypeAnswer(ByVal box As Form, ByVal text As String)
+        box.Controls.OfType(Of TextBox)().Single().Text = text
+        Press(box, "OK")
+    End Sub
+
     ''' <summary>Reads one value from the stand-in database of the current working folder.</summary>
     Public Function Query(ByVal sql As String) As Object
         Dim cmd As New OdbcCommand(sql, WindowsApplication1.My.MyProject.Forms.frmMain.cnApp)

@@ -70,11 +70,7 @@ Public Class ScenarioEditorTests
         Edit(Of frmScenarioEdit)(main.PesticideUseSiteAreasTreatedToolStripMenuItem,
                             Sub(form)
                                 form.lstScenarios.SelectedIndex = 0
-                                Answer(AddressOf form.cmdAdd.PerformClick,
-                                       Sub(box)
-                                           box.Controls.OfType(Of TextBox)().Single().Text = "My New Yard"
-                                           Press(box, "OK")
-                                       End Sub)
+                                Answer(AddressOf form.cmdAdd.PerformClick, Sub(box) TypeAnswer(box, "My New Yard"))
                                 Assert.Equal("My New Yard", form.lstScenarios.SelectedItem)
                                 Assert.Equal({"FP", "LN"}, form.lstUseSite.Items.Cast(Of DataRowView)().Select(Function(r) r("UseSite")))
                             End Sub)
