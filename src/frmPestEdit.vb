@@ -86,6 +86,7 @@ Public Class frmPestEdit
     End Sub
 
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
+        CType(bsChem.Current, DataRowView)?.BeginEdit()
         SetEditMode(True)
     End Sub
 

@@ -36,12 +36,13 @@ Public Class PesticideEditorTests
         Dim main As frmMain = StartMain()
         Edit(Of frmPestEdit)(main.PesticidePropertiesToolStripMenuItem,
                              Sub(form)
+                                 form.lstChemName.SelectedIndex = 1
                                  form.cmdEdit.PerformClick()
-                                 TypeInto(form.txtKoc, "5000")
+                                 TypeInto(form.txtKoc, "999")
                                  form.cmdCancel.PerformClick()
-                                 Assert.Equal("236610", form.txtKoc.Text)
+                                 Assert.Equal("100000", form.txtKoc.Text)
                              End Sub)
-        Assert.Equal(236610.0, Query("SELECT Koc FROM tblChemical WHERE ChemID = 1"))
+        Assert.Equal(100000.0, Query("SELECT Koc FROM tblChemical WHERE ChemID = 2"))
     End Sub
 
     <Fact>
