@@ -431,6 +431,10 @@ Public Class frmAppScenarioEdit
         Try
 
             SetEditMode(False)
+            ' The dates that cboNumApps set to 99/99 are written to the row as well.
+            For Each dateBox As TextBox In {txtDate1, txtDate2, txtDate3, txtDate4, txtDate5, txtDate6, txtDate7, txtDate8}
+                dateBox.DataBindings("Text").WriteValue()
+            Next
             ' EndEdit commits the current row into the DataSet before Update writes the changes to
             ' tblAppInputs.
             bsApp.EndEdit()

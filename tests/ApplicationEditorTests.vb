@@ -116,7 +116,10 @@ Public Class ApplicationEditorTests
                              Assert.Equal("99/99", form.txtDate3.Text)
                              Assert.False(form.txtDate8.Enabled)
                              Assert.Equal("99/99", form.txtDate8.Text)
+                             form.cmdSave.PerformClick()
                          End Sub)
+        Assert.Equal("99/99", Query("SELECT Date3 FROM tblAppInputs WHERE AppScenarioID = 2 AND UseSite = 'LN'"))
+        Assert.Equal("99/99", Query("SELECT Date8 FROM tblAppInputs WHERE AppScenarioID = 2 AND UseSite = 'LN'"))
     End Sub
 
     <Fact>

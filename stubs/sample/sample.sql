@@ -21,7 +21,7 @@ INSERT INTO tblAppInputs (AppScenarioID, UseSite, AppRate, CaMethod, AppHr, NumA
     (1, 'FP', 0.5, 2, 10, 2, 1, 7, '4/15', '7/15', '99/99', '99/99', '99/99', '99/99', '99/99', '99/99', 'C:\Models\SWMM_AGRO\Applications\Default\Pest_FP.dat'),
     (1, 'LN', 1.5, 1, 10, 8, 1, 7, '3/1', '4/12', '5/24', '7/5', '8/16', '9/27', '11/8', '12/20', 'C:\Models\SWMM_AGRO\Applications\Default\PstLN_6Week.dat'),
     (2, 'FP', 0.25, 2, 9, 1, 1, 7, '5/1', '99/99', '99/99', '99/99', '99/99', '99/99', '99/99', '99/99', 'C:\Models\SWMM_AGRO\Applications\Draft\Pest_FP.dat'),
-    (2, 'LN', 1.0, 2, 9, 3, 2, 10, '4/1', '6/1', '8/1', '99/99', '99/99', '99/99', '99/99', '99/99', 'C:\Models\SWMM_AGRO\Applications\Draft\Pest_LN.dat'),
+    (2, 'LN', 1.0, 2, 9, 8, 2, 10, '4/1', '6/1', '8/1', '9/15', '10/1', '10/15', '11/1', '11/15', 'C:\Models\SWMM_AGRO\Applications\Draft\Pest_LN.dat'),
     (3, 'FP', 0.75, 2, 11, 2, 1, 7, '5/15', '8/15', '99/99', '99/99', '99/99', '99/99', '99/99', '99/99', 'C:\Models\SWMM_AGRO\Applications\Sample\Pest_FP.dat'),
     (3, 'LN', 2.0, 2, 11, 1, 1, 7, '6/1', '99/99', '99/99', '99/99', '99/99', '99/99', '99/99', '99/99', 'C:\Models\SWMM_AGRO\Applications\Sample\Pest_LN.dat');
 
