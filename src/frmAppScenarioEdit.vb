@@ -83,7 +83,7 @@ Public Class frmAppScenarioEdit
                 lstPestApps.Enabled = True
 
                 Dim drsPestApps() As DataRow
-                drsPestApps = tbAppSenarios.Select("ScenarioName = '" & lstScenarios.SelectedItem & "'")
+                drsPestApps = tbAppSenarios.Select("ScenarioName = '" & Replace(lstScenarios.SelectedItem, "'", "''") & "'")
 
 
                 For n = 0 To drsPestApps.Length - 1
@@ -98,8 +98,8 @@ Public Class frmAppScenarioEdit
             If lstPestApps.SelectedItems.Count >= 1 And _
                     lstScenarios.SelectedItems.Count >= 1 Then
                 Dim drsPestApps() As DataRow
-                drsPestApps = tbAppSenarios.Select("ScenarioName = '" & lstScenarios.SelectedItem & _
-                    "' AND AppScenarioName = '" & lstPestApps.SelectedItem & "'")
+                drsPestApps = tbAppSenarios.Select("ScenarioName = '" & Replace(lstScenarios.SelectedItem, "'", "''") & _
+                    "' AND AppScenarioName = '" & Replace(lstPestApps.SelectedItem, "'", "''") & "'")
                 ' display valid application time series directory
                 txtAppTSLocation.Text = drsPestApps(0)("ApplicationsFolder")
                 cmdAdd.Enabled = True
@@ -118,8 +118,8 @@ Public Class frmAppScenarioEdit
                     lstScenarios.SelectedItems.Count >= 1 Then
 
                 Dim drsPestApps() As DataRow
-                drsPestApps = tbAppSenarios.Select("ScenarioName = '" & lstScenarios.SelectedItem & _
-                    "' AND AppScenarioName = '" & lstPestApps.SelectedItem & "'")
+                drsPestApps = tbAppSenarios.Select("ScenarioName = '" & Replace(lstScenarios.SelectedItem, "'", "''") & _
+                    "' AND AppScenarioName = '" & Replace(lstPestApps.SelectedItem, "'", "''") & "'")
                 txtAppTSLocation.Text = drsPestApps(0)("ApplicationsFolder")
                 intAppScenarioID = drsPestApps(0)("AppScenarioID")
                 strAppScenarioPath = drsPestApps(0)("ApplicationsFolder")
@@ -193,6 +193,12 @@ Public Class frmAppScenarioEdit
                 ' backslash: "C:\Apps" becomes "C:\Apps\", giving "C:\Apps\Pest_LN.dat". Edit
                 ' backups rely on this too.
                 strWorkDir = strWorkDir & "\"
+            End If
+            ' The copy's files take the same names as the original's, so a folder that another
+            ' application scenario already uses is refused.
+            If tbAppSenarios.Select("ApplicationsFolder = '" & Replace(strWorkDir, "'", "''") & "'").Length > 0 Then
+                MsgBox("The folder " & strWorkDir & " is already used by another pesticide application time series. Please choose another folder.", MsgBoxStyle.Information, "SWMM-AGRO")
+                Exit Sub
             End If
 
             ' insert the new application record
@@ -332,10 +338,13 @@ Public Class frmAppScenarioEdit
                 'delete the app inputs directory and all its content
                 strWorkDir = txtAppTSLocation.Text
                 ' This deletes the whole ApplicationsFolder and everything in it, not only the
-                ' .dat files. If this throws, the input rows are already deleted in the database
-                ' but the tblAppScenarios row is kept, because the Catch skips the steps below.
-                My.Computer.FileSystem.DeleteDirectory(strWorkDir, _
-                            Microsoft.VisualBasic.FileIO.DeleteDirectoryOption.DeleteAllContents)
+                ' .dat files, unless another application scenario uses the same folder. If this
+                ' throws, the input rows are already deleted in the database but the
+                ' tblAppScenarios row is kept, because the Catch skips the steps below.
+                If tbAppSenarios.Select("ApplicationsFolder = '" & Replace(strWorkDir, "'", "''") & "' AND AppScenarioID <> " & intAppScenarioID).Length = 0 Then
+                    My.Computer.FileSystem.DeleteDirectory(strWorkDir, _
+                                Microsoft.VisualBasic.FileIO.DeleteDirectoryOption.DeleteAllContents)
+                End If
 
                 ' delete the record from tblAppScenarios
                 strSQL = "DELETE AppScenarioID FROM tblAppScenarios WHERE AppScenarioID = " + _
@@ -476,16 +485,16 @@ Public Class frmAppScenarioEdit
 
     Private Sub EnableButtons(ByVal IsEnabled As Boolean)
         cmdAdd.Enabled = IsEnabled
-        ' For default scenarios, Delete, Edit and Create are disabled when a selection exists, so
-        ' a default can only be copied with Add.
+        ' For default scenarios, Delete, Edit and Create stay disabled, so a default can only be
+        ' copied with Add.
         If intIsDefault = 0 Then
             cmdDel.Enabled = IsEnabled
             cmdEdit.Enabled = IsEnabled
             cmdCreateTS.Enabled = IsEnabled
         Else
-            cmdDel.Enabled = Not (IsEnabled)
-            cmdEdit.Enabled = Not (IsEnabled)
-            cmdCreateTS.Enabled = Not (IsEnabled)
+            cmdDel.Enabled = False
+            cmdEdit.Enabled = False
+            cmdCreateTS.Enabled = False
         End If
     End Sub
 
@@ -531,7 +540,7 @@ Public Class frmAppScenarioEdit
             strScenario = drsScens(0)("ScenarioName")
 
             ' then get the location or tserr precip file
-            drsScens = frmMain.tbScenarios.Select("ScenarioName = '" & strScenario & "'")
+            drsScens = frmMain.tbScenarios.Select("ScenarioName = '" & Replace(strScenario, "'", "''") & "'")
             strTemp = drsScens(0)("HourlyPrecipTable")
             strPrecipFile = FileName(strTemp, False)
             ' Keeps only the folder part of HourlyPrecipTable by cutting the file name and one
@@ -579,10 +588,11 @@ Public Class frmAppScenarioEdit
 
         Catch eR As Exception
             MsgBox(eR.Message, MsgBoxStyle.Information, "SWMM-AGRO")
+            Me.Cursor = Cursors.Default
+            Exit Sub
         End Try
 
-        ' Runs after the Try, so the cursor is restored and this message is shown even when an
-        ' error was reported.
+        ' Reached only when no error was reported.
         Me.Cursor = Cursors.Default
         MsgBox("Finihsed writing pesticide application time series to: " & strAppScenarioPath, _
                 MsgBoxStyle.Information, "SWMM_AGRO")

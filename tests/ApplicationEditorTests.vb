@@ -31,6 +31,9 @@ Public Class ApplicationEditorTests
                              Assert.False(form.cmdEdit.Enabled)
                              Assert.False(form.cmdDel.Enabled)
                              Assert.True(form.cmdAdd.Enabled)
+                             ' With the selection cleared, as refilling the list does, Delete stays off.
+                             form.lstPestApps.ClearSelected()
+                             Assert.False(form.cmdDel.Enabled)
                          End Sub)
     End Sub
 
@@ -125,25 +128,50 @@ Public Class ApplicationEditorTests
     <Fact>
     Public Sub AddNewCopiesApplicationIntoTheChosenFolder()
         Dim main As frmMain = StartMain()
-        Dim folder As String = "C:\Models\SWMM_AGRO\Applications\Draft"
+        Dim folder As String = "C:\Models\SWMM_AGRO\Applications\Copy"
+        EditApplications(main, "Default Residential", "Draft Applications",
+                         Sub(form)
+                             ' A third window, an error message, would be closed here and fail the folder check below.
+                             Answer(AddressOf form.cmdAdd.PerformClick,
+                                    Sub(dialog)
+                                        If dialog.Controls.OfType(Of TextBox)().Any() Then
+                                            TypeAnswer(dialog, "Joe's Applications")
+                                        Else
+                                            form.FolderBrowserDialog1.SelectedPath = folder
+                                            dialog.DialogResult = DialogResult.OK
+                                        End If
+                                    End Sub, 3)
+                             Assert.Equal("Joe's Applications", form.lstPestApps.SelectedItem)
+                             Assert.Equal(folder & "\", form.txtAppTSLocation.Text)
+                         End Sub)
+        Assert.Equal(4, Query("SELECT AppScenarioID FROM tblAppScenarios WHERE AppScenarioName = 'Joe''s Applications'"))
+        Assert.Equal(folder & "\", Query("SELECT ApplicationsFolder FROM tblAppScenarios WHERE AppScenarioID = 4"))
+        Assert.Equal(folder & "\Pest_LN.dat", Query("SELECT OutFile FROM tblAppInputs WHERE AppScenarioID = 4 AND UseSite = 'LN'"))
+        Assert.Equal(1.0, Query("SELECT AppRate FROM tblAppInputs WHERE AppScenarioID = 4 AND UseSite = 'LN'"))
+        Assert.Equal(2, Query("SELECT COUNT(*) FROM tblAppInputs WHERE AppScenarioID = 4"))
+    End Sub
+
+    <Fact>
+    Public Sub AddNewRefusesAFolderInUse()
+        Dim main As frmMain = StartMain()
+        Dim refusal As String = Nothing
         EditApplications(main, "Default Residential", "Draft Applications",
                          Sub(form)
                              Answer(AddressOf form.cmdAdd.PerformClick,
                                     Sub(dialog)
                                         If dialog.Controls.OfType(Of TextBox)().Any() Then
                                             TypeAnswer(dialog, "Copied Applications")
+                                        ElseIf dialog.GetType().Name = "MessageBoxForm" Then
+                                            refusal = MessageText(dialog)
+                                            Press(dialog, "OK")
                                         Else
-                                            form.FolderBrowserDialog1.SelectedPath = folder
+                                            ' The folder offered is the copied scenario's own.
                                             dialog.DialogResult = DialogResult.OK
                                         End If
-                                    End Sub, 2)
-                             Assert.Equal("Copied Applications", form.lstPestApps.SelectedItem)
+                                    End Sub, 3)
                          End Sub)
-        Assert.Equal(4, Query("SELECT AppScenarioID FROM tblAppScenarios WHERE AppScenarioName = 'Copied Applications'"))
-        Assert.Equal(folder & "\", Query("SELECT ApplicationsFolder FROM tblAppScenarios WHERE AppScenarioID = 4"))
-        Assert.Equal(folder & "\Pest_LN.dat", Query("SELECT OutFile FROM tblAppInputs WHERE AppScenarioID = 4 AND UseSite = 'LN'"))
-        Assert.Equal(1.0, Query("SELECT AppRate FROM tblAppInputs WHERE AppScenarioID = 4 AND UseSite = 'LN'"))
-        Assert.Equal(2, Query("SELECT COUNT(*) FROM tblAppInputs WHERE AppScenarioID = 4"))
+        Assert.StartsWith("The folder C:\Models\SWMM_AGRO\Applications\Draft\ is already used", refusal)
+        Assert.Equal(3, Query("SELECT COUNT(*) FROM tblAppScenarios"))
     End Sub
 
     <Fact>
@@ -168,5 +196,15 @@ Public Class ApplicationEditorTests
         Assert.Equal(0, Query("SELECT COUNT(*) FROM tblAppScenarios WHERE AppScenarioID = 2"))
         Assert.False(Directory.Exists("C:/Models/SWMM_AGRO/Applications/Draft"))
         Assert.Equal(4, Query("SELECT COUNT(*) FROM tblAppInputs"))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteKeepsAFolderAnotherApplicationUses()
+        Dim main As frmMain = StartMain()
+        Query("UPDATE tblAppScenarios SET ApplicationsFolder = 'C:\Models\SWMM_AGRO\Applications\Draft\' WHERE AppScenarioID = 3")
+        EditApplications(main, "Default Residential", "Draft Applications",
+                         Sub(form) Answer(AddressOf form.cmdDel.PerformClick, Sub(box) Press(box, "Yes")))
+        Assert.Equal(0, Query("SELECT COUNT(*) FROM tblAppScenarios WHERE AppScenarioID = 2"))
+        Assert.True(Directory.Exists("C:/Models/SWMM_AGRO/Applications/Draft"))
     End Sub
 End Class
