@@ -109,7 +109,7 @@ Public Class frmScenarioEdit
 
                 ' Scenarios are found by name, so names are treated as unique, and the first match
                 ' is used.
-                Dim drWait() As DataRow = tbScenarios.Select("ScenarioName = '" & lstScenarios.SelectedItem & "'")
+                Dim drWait() As DataRow = tbScenarios.Select("ScenarioName = '" & Replace(lstScenarios.SelectedItem, "'", "''") & "'")
                 Dim strFile, strDir As String
 
                 strFile = FileName(drWait(0)("ScenarioFile"), False)
@@ -173,7 +173,7 @@ Public Class frmScenarioEdit
 
         cmdAdd.Enabled = IsEnabled
 
-        ' For a default scenario, these three buttons take the opposite of IsEnabled.
+        ' For a default scenario, these three buttons stay disabled.
         If intIsDefault = 0 Then
 
             cmdDel.Enabled = IsEnabled
@@ -182,9 +182,9 @@ Public Class frmScenarioEdit
 
         Else
 
-            cmdDel.Enabled = Not IsEnabled
-            cmdEdit.Enabled = Not IsEnabled
-            cmdCreateScenario.Enabled = Not IsEnabled
+            cmdDel.Enabled = False
+            cmdEdit.Enabled = False
+            cmdCreateScenario.Enabled = False
 
         End If
 
@@ -343,6 +343,7 @@ Public Class frmScenarioEdit
             ' EndEdit pushes the bound text-box values into the row before Update writes them.
             bsApp.EndEdit()
             daApp.Update(dsAppDb.tblScenarioAppExtents)
+            bolUseSiteLoaded = True
 
         Catch ex As Exception
 
@@ -359,49 +360,57 @@ Public Class frmScenarioEdit
             Exit Sub
         End If
 
-        If MsgBox("Are you sure you want to delete the current scenario?", MsgBoxStyle.YesNo, "SWMM-AGRO") = MsgBoxResult.Yes Then
+        Try
 
-            ' The .inp file is only deleted when the scenario is marked as created.
-            If chkScenario_Created.Checked Then
-                File.Delete(txtScenarioLocation.Text & "\" & txtScenarioFile.Text)
-                txtScenarioLocation.Text = ""
-                txtScenarioFile.Text = ""
+            If MsgBox("Are you sure you want to delete the current scenario?", MsgBoxStyle.YesNo, "SWMM-AGRO") = MsgBoxResult.Yes Then
+
+                ' The .inp file is only deleted when the scenario is marked as created.
+                If chkScenario_Created.Checked Then
+                    File.Delete(txtScenarioLocation.Text & "\" & txtScenarioFile.Text)
+                    txtScenarioLocation.Text = ""
+                    txtScenarioFile.Text = ""
+                End If
+
+                Dim intCount As Integer = lstUseSite.Items.Count
+                Dim strSQL As String
+
+                ' The flag is off so the use-site handler does not read rows while they are being
+                ' removed.
+                bolUseSiteLoaded = False
+
+                ' The count is taken first because the list shrinks. Each pass deletes whichever row
+                ' is now first in the filtered view, and the Update below sends the deletes.
+                For i As Integer = 0 To intCount - 1
+                    lstUseSite.SelectedIndex = 0
+                    bsApp.RemoveCurrent()
+                    bsApp.EndEdit()
+                Next
+
+                daApp.Update(dsAppDb.tblScenarioAppExtents)
+
+                strSQL = "DELETE ScenarioID FROM tblScenarios WHERE ScenarioID = " & intScenarioID & ";"
+                cmd = New OdbcCommand(strSQL, frmMain.cnApp)
+                cmd.CommandTimeout = 30
+                cmd.ExecuteNonQuery()
+
+                strSQL = "DELETE ScenarioName FROM tblAppScenarios WHERE ScenarioName = ?;"
+                cmd = New OdbcCommand(strSQL, frmMain.cnApp)
+                cmd.Parameters.AddWithValue("@ScenarioName", strScenarioName)
+                cmd.CommandTimeout = 30
+                cmd.ExecuteNonQuery()
+
+                bolUseSiteLoaded = True
+
+                UpdateLists()
+
+
             End If
 
-            Dim intCount As Integer = lstUseSite.Items.Count
-            Dim strSQL As String
+        Catch ex As Exception
 
-            ' The flag is off so the use-site handler does not read rows while they are being
-            ' removed.
-            bolUseSiteLoaded = False
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "SWMM-AGRO")
 
-            ' The count is taken first because the list shrinks. Each pass deletes whichever row
-            ' is now first in the filtered view, and the Update below sends the deletes.
-            For i As Integer = 0 To intCount - 1
-                lstUseSite.SelectedIndex = 0
-                bsApp.RemoveCurrent()
-                bsApp.EndEdit()
-            Next
-
-            daApp.Update(dsAppDb.tblScenarioAppExtents)
-
-            strSQL = "DELETE ScenarioID FROM tblScenarios WHERE ScenarioID = " & intScenarioID & ";"
-            cmd = New OdbcCommand(strSQL, frmMain.cnApp)
-            cmd.CommandTimeout = 30
-            cmd.ExecuteNonQuery()
-
-            strSQL = "DELETE ScenarioName FROM tblAppScenarios WHERE ScenarioName = ?;"
-            cmd = New OdbcCommand(strSQL, frmMain.cnApp)
-            cmd.Parameters.AddWithValue("@ScenarioName", strScenarioName)
-            cmd.CommandTimeout = 30
-            cmd.ExecuteNonQuery()
-
-            bolUseSiteLoaded = True
-
-            UpdateLists()
-
-
-        End If
+        End Try
 
     End Sub
 
@@ -418,10 +427,20 @@ Public Class frmScenarioEdit
             ' file is placed in the same folder as the source scenario's file.
             Dim strScenarioFileNew As String = Replace(Trim(strNewScenario), " ", "") & ".inp"
 
-            Dim drWait() As DataRow = tbScenarios.Select("ScenarioName = '" & lstScenarios.SelectedItem & "'")
+            Dim drWait() As DataRow = tbScenarios.Select("ScenarioName = '" & Replace(lstScenarios.SelectedItem, "'", "''") & "'")
 
             Dim strFilePath As String = FileDir(drWait(0)("ScenarioFile"))
             Dim strFileNew As String = strFilePath & "\" & strScenarioFileNew
+
+            ' Scenarios are found by name, and the copy must not overwrite another scenario's file.
+            If tbScenarios.Select("ScenarioName = '" & Replace(strNewScenario, "'", "''") & "'").Length > 0 Then
+                MsgBox("A scenario named " & strNewScenario & " already exists. Please enter another name.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "SWMM-AGRO")
+                Exit Sub
+            End If
+            If File.Exists(strFileNew) Then
+                MsgBox("The file " & strFileNew & " already exists. Please enter another name.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "SWMM-AGRO")
+                Exit Sub
+            End If
 
             FileCopy(drWait(0)("ScenarioFile"), strFileNew)
 
@@ -509,6 +528,7 @@ Public Class frmScenarioEdit
             ' A refill is needed because the rows inserted above were added by direct SQL, which
             ' the bound table does not see.
             daApp.Fill(dsAppDb.tblScenarioAppExtents)
+            bolUseSiteLoaded = True
 
         Catch ex As Exception
 
@@ -581,7 +601,7 @@ Public Class frmScenarioEdit
             ' The new file is written to a _tmp.inp copy first. The original is only deleted and
             ' replaced once the whole file has been written. If the write fails, the original
             ' stays as it was.
-            Dim strFileNew As String = txtScenarioLocation.Text & "\" & Replace(txtScenarioFile.Text, ".inp", "_tmp.inp")
+            Dim strFileNew As String = txtScenarioLocation.Text & "\" & Replace(txtScenarioFile.Text, ".inp", "_tmp.inp", 1, -1, CompareMethod.Text)
             FileOpen(1, strFileNew, OpenMode.Append)
             FileClose(1)
 
@@ -715,7 +735,7 @@ Public Class frmScenarioEdit
                     If StrComp(strUseSite, "None") <> 0 Then
                         ' Extent rows are matched by scenario name and use site, not by
                         ' ScenarioID.
-                        drWaitAppExt = tbAppExt.Select("ScenarioName = '" & strScenarioName & "' AND UseSite = '" & strUseSite & "'")
+                        drWaitAppExt = tbAppExt.Select("ScenarioName = '" & Replace(strScenarioName, "'", "''") & "' AND UseSite = '" & strUseSite & "'")
                         dblAppFrac = drWaitAppExt(0)("Household_Frac")
                         dblAppExtent = drWaitAppExt(0)("UseSite_TreatedFracAlwy")
                         dblFP_Out = drWaitAppExt(0)("UseSite_TreatedFracSome")

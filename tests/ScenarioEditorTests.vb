@@ -70,16 +70,44 @@ Public Class ScenarioEditorTests
         Edit(Of frmScenarioEdit)(main.PesticideUseSiteAreasTreatedToolStripMenuItem,
                             Sub(form)
                                 form.lstScenarios.SelectedIndex = 0
-                                Answer(AddressOf form.cmdAdd.PerformClick, Sub(box) TypeAnswer(box, "My New Yard"))
-                                Assert.Equal("My New Yard", form.lstScenarios.SelectedItem)
+                                ' A second window, an error message, would fail the test.
+                                Answer(AddressOf form.cmdAdd.PerformClick, Sub(box) TypeAnswer(box, "Joe's New Yard"), 2)
+                                Assert.Equal("Joe's New Yard", form.lstScenarios.SelectedItem)
+                                Assert.Equal("Joe'sNewYard.inp", form.txtScenarioFile.Text)
                                 Assert.Equal({"FP", "LN"}, form.lstUseSite.Items.Cast(Of DataRowView)().Select(Function(r) r("UseSite")))
                             End Sub)
-        Assert.Equal({"Default Residential", "Sample Residential", "My New Yard"}, main.lstScenarios.Items.Cast(Of String)())
-        Assert.Equal("C:\Models\SWMM_AGRO\Scenarios\MyNewYard.inp", Query("SELECT ScenarioFile FROM tblScenarios WHERE ScenarioID = 3"))
+        Assert.Equal({"Default Residential", "Sample Residential", "Joe's New Yard"}, main.lstScenarios.Items.Cast(Of String)())
+        Assert.Equal("C:\Models\SWMM_AGRO\Scenarios\Joe'sNewYard.inp", Query("SELECT ScenarioFile FROM tblScenarios WHERE ScenarioID = 3"))
         Assert.Equal(0, Query("SELECT Is_Default FROM tblScenarios WHERE ScenarioID = 3"))
-        Assert.True(File.Exists("C:/Models/SWMM_AGRO/Scenarios/MyNewYard.inp"))
-        Assert.Equal(2, Query("SELECT COUNT(*) FROM tblAppScenarios WHERE ScenarioName = 'My New Yard'"))
-        Assert.Equal(0.3, Query("SELECT Household_Frac FROM tblScenarioAppExtents WHERE ScenarioID = 3 AND UseSite = 'LN' AND ScenarioName = 'My New Yard'"))
+        Assert.True(File.Exists("C:/Models/SWMM_AGRO/Scenarios/Joe'sNewYard.inp"))
+        Assert.Equal(2, Query("SELECT COUNT(*) FROM tblAppScenarios WHERE ScenarioName = 'Joe''s New Yard'"))
+        Assert.Equal(0.3, Query("SELECT Household_Frac FROM tblScenarioAppExtents WHERE ScenarioID = 3 AND UseSite = 'LN' AND ScenarioName = 'Joe''s New Yard'"))
+    End Sub
+
+    <Fact>
+    Public Sub AddNewRefusesATakenNameOrFile()
+        Dim main As frmMain = StartMain()
+        Dim sample As String = File.ReadAllText("C:/Models/SWMM_AGRO/Scenarios/SampleResidential.inp")
+        Dim refusals As New List(Of String)
+        Edit(Of frmScenarioEdit)(main.PesticideUseSiteAreasTreatedToolStripMenuItem,
+                            Sub(form)
+                                form.lstScenarios.SelectedIndex = 0
+                                For Each name As String In {"Sample Residential", "SampleResidential"}
+                                    Answer(AddressOf form.cmdAdd.PerformClick,
+                                           Sub(box)
+                                               If box.Controls.OfType(Of TextBox)().Any() Then
+                                                   TypeAnswer(box, name)
+                                               Else
+                                                   refusals.Add(MessageText(box))
+                                                   Press(box, "OK")
+                                               End If
+                                           End Sub, 2)
+                                Next
+                            End Sub)
+        Assert.Equal({"A scenario named Sample Residential already exists. Please enter another name.",
+                      "The file C:\Models\SWMM_AGRO\Scenarios\SampleResidential.inp already exists. Please enter another name."}, refusals)
+        Assert.Equal(2, Query("SELECT COUNT(*) FROM tblScenarios"))
+        Assert.Equal(sample, File.ReadAllText("C:/Models/SWMM_AGRO/Scenarios/SampleResidential.inp"))
     End Sub
 
     <Fact>
@@ -133,6 +161,9 @@ Public Class ScenarioEditorTests
     <Fact>
     Public Sub CreateScenarioFileWritesRaingagesAndLoadings()
         Dim main As frmMain = StartMain()
+        ' An upper-case extension, as Windows file names allow.
+        File.Move("C:/Models/SWMM_AGRO/Scenarios/SampleResidential.inp", "C:/Models/SWMM_AGRO/Scenarios/SampleResidential.INP")
+        Query("UPDATE tblScenarios SET ScenarioFile = 'C:\Models\SWMM_AGRO\Scenarios\SampleResidential.INP' WHERE ScenarioID = 2")
         Dim done As String = Nothing
         Edit(Of frmScenarioEdit)(main.PesticideUseSiteAreasTreatedToolStripMenuItem,
                             Sub(form)
@@ -147,7 +178,7 @@ Public Class ScenarioEditorTests
                             End Sub)
         Assert.Equal("Done writing .inp file.", done)
         Assert.Equal(1, Query("SELECT Scenario_Created FROM tblScenarios WHERE ScenarioID = 2"))
-        Dim lines() As String = File.ReadAllLines("C:/Models/SWMM_AGRO/Scenarios/SampleResidential.inp")
+        Dim lines() As String = File.ReadAllLines("C:/Models/SWMM_AGRO/Scenarios/SampleResidential.INP")
         Dim line = Function(start As String) lines.First(Function(l) l.StartsWith(start))
         ' Irrigation 2 (without overspray) waters the lawn only.
         Assert.Equal("S1_LN            RG_Irr           Outlet           0.05     0        60       2        0        ", line("S1_LN   "))
