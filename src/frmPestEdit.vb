@@ -107,7 +107,7 @@ Public Class frmPestEdit
 
     Private Sub cmdDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDel.Click
         Dim chemRow() As DataRow
-        If MsgBox("Are you sure you want to delete the current chemical?", MsgBoxStyle.YesNo, "SWMM-AGRO") = MsgBoxResult.Yes Then
+        If bsChem.Current IsNot Nothing AndAlso MsgBox("Are you sure you want to delete the current chemical?", MsgBoxStyle.YesNo, "SWMM-AGRO") = MsgBoxResult.Yes Then
             bsChem.RemoveCurrent()
 
             ' Reseeds from the rows left after the removal, so later adds follow the current
@@ -134,14 +134,21 @@ Public Class frmPestEdit
         Dim newRowView As DataRowView = bsChem.Current
         ' Copies columns 1 to cntBindings - 1 (1 to 17) from the previous row, so column 0,
         ' ChemID, keeps its auto-incremented value. This assumes columns 1 to 17 are the bound
-        ' data fields.
-        For i As Integer = 1 To cntBindings - 1
-            newRowView(i) = rowView(i)
-        Next
+        ' data fields. An empty list has no previous row, and the new row starts blank.
+        If rowView IsNot Nothing Then
+            For i As Integer = 1 To cntBindings - 1
+                newRowView(i) = rowView(i)
+            Next
+        End If
 
 
         ' Prompt the user for the new item's description.
         Dim newDescription As String = InputBox("Enter the new Chemical name:", "Chemical Name", "NewPest")
+        ' Cancel returns "", and the new row is dropped.
+        If newDescription = "" Then
+            bsChem.CancelEdit()
+            Exit Sub
+        End If
 
         ' Use the entered description.
         newRowView("ChemName") = newDescription

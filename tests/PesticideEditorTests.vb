@@ -70,4 +70,18 @@ Public Class PesticideEditorTests
         Assert.Equal({"Permethrin"}, main.lstPestProps.Items.Cast(Of String)())
         Assert.Equal(0, Query("SELECT COUNT(*) FROM tblChemical WHERE ChemName = 'Bifenthrin'"))
     End Sub
+
+    <Fact>
+    Public Sub AddWithNoPesticideLeftStartsABlankOne()
+        Dim main As frmMain = StartMain()
+        Edit(Of frmPestEdit)(main.PesticidePropertiesToolStripMenuItem,
+                             Sub(form)
+                                 Answer(AddressOf form.cmdDel.PerformClick, Sub(box) Press(box, "Yes"))
+                                 Answer(AddressOf form.cmdDel.PerformClick, Sub(box) Press(box, "Yes"))
+                                 Answer(AddressOf form.cmdAdd.PerformClick, Sub(box) TypeAnswer(box, "Cypermethrin"))
+                                 Assert.Equal({"Cypermethrin"}, form.lstChemName.Items.Cast(Of DataRowView)().Select(Function(r) r("ChemName")))
+                                 ' Mono validates every box on closing, and the blank number boxes would keep the window open.
+                                 Answer(AddressOf form.cmdDel.PerformClick, Sub(box) Press(box, "Yes"))
+                             End Sub)
+    End Sub
 End Class
