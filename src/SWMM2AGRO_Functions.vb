@@ -76,6 +76,7 @@ Module SWMM2AGRO_Functions
             strSQL = "SELECT * INTO OutletFlow" & strSuffix & " IN '" & strDatabase & "' FROM OutletFlowImport.txt ORDER BY Year ASC, Month ASC, Day ASC, Hour ASC, Min ASC;"
             cmd = New OleDbCommand(strSQL, txtDB)
             cmd.ExecuteNonQuery()
+            txtDB.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
@@ -178,6 +179,7 @@ Module SWMM2AGRO_Functions
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information)
+            FileClose(1)
             Return False
         End Try
         FileClose(1)
@@ -185,8 +187,8 @@ Module SWMM2AGRO_Functions
 
     End Function
     Public Function PokeAgroExcel(ByRef pChemRow() As DataRow) As Boolean
+        Dim ObjExcel As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
-            Dim ObjExcel As Microsoft.Office.Interop.Excel.Application
             Dim ObjWorkBook As Microsoft.Office.Interop.Excel.Workbook
             Dim ObjWorkSheet As Microsoft.Office.Interop.Excel.Worksheet
             Dim GUIDType As System.Type = System.Type.GetTypeFromCLSID(New Guid("00024500-0000-0000-C000-000000000046"))
@@ -222,6 +224,11 @@ Module SWMM2AGRO_Functions
             Return True
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information)
+            ' Excel started before the error is quit, so no hidden instance is left running.
+            If ObjExcel IsNot Nothing Then
+                ObjExcel.Quit()
+                releaseObject(ObjExcel)
+            End If
             Return False
         End Try
     End Function
@@ -268,7 +275,7 @@ Module SWMM2AGRO_Functions
 
         'return filename, starting at character lEndChar and continuing to end of string
         If lEndChar - 1 = Len(sFilePath) Then
-            FileName = Left(sFilePath, 1)
+            FileName = ""
         Else
             FileName = Mid(sFilePath, lEndChar)
         End If
@@ -383,6 +390,7 @@ Module SWMM2AGRO_Functions
         da.SelectCommand = cmd
         Dim dt As New DataTable
         da.Fill(dt)
+        cn.Close()
         Dim i As Integer
         Dim j As Integer
         Dim k As Integer

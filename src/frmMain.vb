@@ -186,8 +186,12 @@ Public Class frmMain
                 'Generate the export files
                 cnTemp.Open()
                 ' These threshold, ET and first-year values are fixed here for every scenario.
-                GenFiles(cnTemp, txtSuffix.Text,
-                 dblThresh, dbl25yrET, intFirstYear, strTSFile, txtOutputFolder.Text)
+                If Not GenFiles(cnTemp, txtSuffix.Text,
+                 dblThresh, dbl25yrET, intFirstYear, strTSFile, txtOutputFolder.Text) Then
+                    ' GenFiles has shown its error; the run stops before AGRO and "DONE!".
+                    cnTemp.Close()
+                    Exit Sub
+                End If
                 cnTemp.Close()
             End If
 
@@ -229,6 +233,7 @@ Public Class frmMain
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information, "SWMM-AGRO")
+            cnTemp?.Close()
         End Try
     End Sub
 
@@ -236,7 +241,9 @@ Public Class frmMain
         'allows user to pick output folder into which files will be written.
         FolderBrowserDialog1.SelectedPath = "C:\Models\SWMM_AGRO\Runs"
         FolderBrowserDialog1.RootFolder = Environment.SpecialFolder.Desktop
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
         txtOutputFolder.Text = FolderBrowserDialog1.SelectedPath
         bolFolderSelected = True
         CheckInputs()
@@ -304,12 +311,12 @@ Public Class frmMain
 
     ''' <summary>
     ''' The "(Required)" placeholder counts as an empty prefix. SelectedItems.Count converts to True
-    ''' when nonzero. A scenario is not checked directly, but an application can only be selected
-    ''' after one is chosen.
+    ''' when nonzero. A refreshed scenario list keeps the application selection, so the scenario is
+    ''' checked as well.
     ''' </summary>
     Private Sub CheckInputs()
         'Enables the Run SWMM-AGRO button if all inputs are populated
-        If bolFolderSelected And txtSuffix.Text <> "" And StrComp(txtSuffix.Text, "(Required)") <> 0 And lstPestApps.SelectedItems.Count > 0 And lstPestProps.SelectedItems.Count Then
+        If bolFolderSelected And txtSuffix.Text <> "" And StrComp(txtSuffix.Text, "(Required)") <> 0 And lstScenarios.SelectedItems.Count > 0 And lstPestApps.SelectedItems.Count > 0 And lstPestProps.SelectedItems.Count Then
             cmdRun.Enabled = True
         Else
             cmdRun.Enabled = False
