@@ -617,16 +617,16 @@ Module SWMM2AGRO_Functions
                 Dim q As Double      'buildup
                 Dim n As Double      'washoff
                 Dim u As Double      'washoff
-                Dim strMakeFirstThree As String
+                Dim strLanduse As String
                 While lines(i) <> "[WASHOFF]" And lines(i) <> ""
                     sSplit = lines(i).Split(" ")
                     ' The landuse key is the first space-separated token cut to 16 characters. A
                     ' name not found in tblLandusePerv makes pRowSel(0) throw.
-                    strMakeFirstThree = Left(sSplit(0), 16)
-                    If strMakeFirstThree = "NeverImp" Or strMakeFirstThree = "NeverPev" Then
+                    strLanduse = Left(sSplit(0), 16)
+                    If strLanduse = "NeverImp" Or strLanduse = "NeverPev" Then
                         q = 0.0
                     Else
-                        pRowSel = dt.Select("Landuse = '" & strMakeFirstThree & "'")
+                        pRowSel = dt.Select("Landuse = '" & strLanduse & "'")
                         If pRowSel(0).Item("PervClass") = "Pervious" Then
                             q = pRow("Kp_p") '1c Qhalfsat
                         Else
@@ -635,7 +635,7 @@ Module SWMM2AGRO_Functions
                     End If
                     ' Characters 57-67 are replaced by an 11-wide value. Only characters 68-88
                     ' follow it, so text beyond column 88 is dropped.
-                    writer.WriteLine(Left(lines(i), 56) & StringLeft(Format(CDbl(q), "#0.0"), 11) & Mid(lines(i), 68, 21))
+                    writer.WriteLine(Left(lines(i), 56) & StringLeft(Format(q, "#0.0"), 11) & Mid(lines(i), 68, 21))
                     i = i + 1
                 End While
                 x = i
@@ -646,12 +646,12 @@ Module SWMM2AGRO_Functions
                 Next
                 While lines(i) <> "[TIMESERIES]" And lines(i) <> ""
                     sSplit = lines(i).Split(" ")
-                    strMakeFirstThree = Left(sSplit(0), 16)
-                    If strMakeFirstThree = "NeverImp" Or strMakeFirstThree = "NeverPev" Then
+                    strLanduse = Left(sSplit(0), 16)
+                    If strLanduse = "NeverImp" Or strLanduse = "NeverPev" Then
                         n = 0.0
                         u = 0.0
                     Else
-                        pRowSel = dt.Select("Landuse = '" & strMakeFirstThree & "'")
+                        pRowSel = dt.Select("Landuse = '" & strLanduse & "'")
                         If pRowSel(0).Item("PervClass") = "Pervious" Then
                             n = pRow("D_p") '2c Washoff Rate
                             u = pRow("s_p")
@@ -662,7 +662,7 @@ Module SWMM2AGRO_Functions
                     End If
                     ' Characters 46-56 and 57-67 are replaced by the washoff rate and exponent.
                     ' The "Scientific" format gives a form like 1.50E-01.
-                    writer.WriteLine(Left(lines(i), 45) & StringLeft(Format(CDbl(n), "Scientific"), 11) & StringLeft(Format(CDbl(u), "#0.00"), 11) & Mid(lines(i), 68, 21))
+                    writer.WriteLine(Left(lines(i), 45) & StringLeft(Format(n, "Scientific"), 11) & StringLeft(Format(u, "#0.00"), 11) & Mid(lines(i), 68, 21))
                     i = i + 1
                 End While
                 x = i

@@ -7,7 +7,7 @@ Public Class frmAppScenarioEdit
     Private daApp As dsChemTableAdapters.tblAppInputsTableAdapter
     Private bsApp As BindingSource
 
-    Private tbAppSenarios As DataTable
+    Private tbAppScenarios As DataTable
     Private adp As OdbcDataAdapter
     Private cmd As OdbcCommand
     Private tbAppInputs As DataTable
@@ -33,7 +33,7 @@ Public Class frmAppScenarioEdit
     Private Sub frmAppScenarioEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
-            ' This runs before the bindings because it fills tbAppSenarios, which the selection
+            ' This runs before the bindings because it fills tbAppScenarios, which the selection
             ' handlers query.
             UpdateLists()
 
@@ -83,7 +83,7 @@ Public Class frmAppScenarioEdit
                 lstPestApps.Enabled = True
 
                 Dim drsPestApps() As DataRow
-                drsPestApps = tbAppSenarios.Select("ScenarioName = '" & Replace(lstScenarios.SelectedItem, "'", "''") & "'")
+                drsPestApps = tbAppScenarios.Select("ScenarioName = '" & Replace(lstScenarios.SelectedItem, "'", "''") & "'")
 
 
                 For n = 0 To drsPestApps.Length - 1
@@ -98,7 +98,7 @@ Public Class frmAppScenarioEdit
             If lstPestApps.SelectedItems.Count >= 1 And _
                     lstScenarios.SelectedItems.Count >= 1 Then
                 Dim drsPestApps() As DataRow
-                drsPestApps = tbAppSenarios.Select("ScenarioName = '" & Replace(lstScenarios.SelectedItem, "'", "''") & _
+                drsPestApps = tbAppScenarios.Select("ScenarioName = '" & Replace(lstScenarios.SelectedItem, "'", "''") & _
                     "' AND AppScenarioName = '" & Replace(lstPestApps.SelectedItem, "'", "''") & "'")
                 ' display valid application time series directory
                 txtAppTSLocation.Text = drsPestApps(0)("ApplicationsFolder")
@@ -118,7 +118,7 @@ Public Class frmAppScenarioEdit
                     lstScenarios.SelectedItems.Count >= 1 Then
 
                 Dim drsPestApps() As DataRow
-                drsPestApps = tbAppSenarios.Select("ScenarioName = '" & Replace(lstScenarios.SelectedItem, "'", "''") & _
+                drsPestApps = tbAppScenarios.Select("ScenarioName = '" & Replace(lstScenarios.SelectedItem, "'", "''") & _
                     "' AND AppScenarioName = '" & Replace(lstPestApps.SelectedItem, "'", "''") & "'")
                 txtAppTSLocation.Text = drsPestApps(0)("ApplicationsFolder")
                 intAppScenarioID = drsPestApps(0)("AppScenarioID")
@@ -196,7 +196,7 @@ Public Class frmAppScenarioEdit
             End If
             ' The copy's files take the same names as the original's, so a folder that another
             ' application scenario already uses is refused.
-            If tbAppSenarios.Select("ApplicationsFolder = '" & Replace(strWorkDir, "'", "''") & "'").Length > 0 Then
+            If tbAppScenarios.Select("ApplicationsFolder = '" & Replace(strWorkDir, "'", "''") & "'").Length > 0 Then
                 MsgBox("The folder " & strWorkDir & " is already used by another pesticide application time series. Please choose another folder.", MsgBoxStyle.Information, "SWMM-AGRO")
                 Exit Sub
             End If
@@ -212,7 +212,7 @@ Public Class frmAppScenarioEdit
             ' AppScenarioID read by the last UpdateLists, plus one.
             cmd.Parameters.AddWithValue("@AppScenarioID", intAppScenarioIDMax + 1)
             cmd.Parameters.AddWithValue("@AppScenarioName", strAppNameBase)
-            cmd.Parameters.AddWithValue("@ScenarioName", CStr(lstScenarios.SelectedItem & ""))
+            cmd.Parameters.AddWithValue("@ScenarioName", lstScenarios.SelectedItem & "")
             cmd.Parameters.AddWithValue("@ApplicationsFolder", strWorkDir)
             cmd.CommandTimeout = 30
             cmd.ExecuteNonQuery()
@@ -289,12 +289,12 @@ Public Class frmAppScenarioEdit
             cmd.CommandTimeout = 30
             adp = New OdbcDataAdapter
             adp.SelectCommand = cmd
-            tbAppSenarios = New DataTable
-            adp.Fill(tbAppSenarios)
+            tbAppScenarios = New DataTable
+            adp.Fill(tbAppScenarios)
             ' Rows are ordered by AppScenarioID, so the last row holds the highest ID, which
             ' becomes the base for new IDs. If tblAppScenarios is empty, Rows(-1) throws and the
             ' Catch shows the message with the lists unfilled.
-            intAppScenarioID = tbAppSenarios.Rows(tbAppSenarios.Rows.Count - 1)("AppScenarioID")
+            intAppScenarioID = tbAppScenarios.Rows(tbAppScenarios.Rows.Count - 1)("AppScenarioID")
             intAppScenarioIDMax = intAppScenarioID
 
             strTemp = lstScenarios.SelectedItem
@@ -341,7 +341,7 @@ Public Class frmAppScenarioEdit
                 ' .dat files, unless another application scenario uses the same folder. If this
                 ' throws, the input rows are already deleted in the database but the
                 ' tblAppScenarios row is kept, because the Catch skips the steps below.
-                If tbAppSenarios.Select("ApplicationsFolder = '" & Replace(strWorkDir, "'", "''") & "' AND AppScenarioID <> " & intAppScenarioID).Length = 0 Then
+                If tbAppScenarios.Select("ApplicationsFolder = '" & Replace(strWorkDir, "'", "''") & "' AND AppScenarioID <> " & intAppScenarioID).Length = 0 Then
                     My.Computer.FileSystem.DeleteDirectory(strWorkDir, _
                                 Microsoft.VisualBasic.FileIO.DeleteDirectoryOption.DeleteAllContents)
                 End If
@@ -535,7 +535,7 @@ Public Class frmAppScenarioEdit
             ' now get precip file info
             ' first find out what Scenario is connected to our app directory
 
-            drsScens = tbAppSenarios.Select("AppScenarioID = " & CStr(intAppScenarioID))
+            drsScens = tbAppScenarios.Select("AppScenarioID = " & intAppScenarioID)
             ' The owning residential scenario is needed to locate its hourly precipitation table.
             strScenario = drsScens(0)("ScenarioName")
 
@@ -571,7 +571,7 @@ Public Class frmAppScenarioEdit
                 ' Columns Date1 to Date8 map to array slots 0 to 7; strAppDates(7) holds eight
                 ' elements.
                 For intCntDates = 0 To 7
-                    strAppDates(intCntDates) = tbTemp.Rows(intCnt)("Date" & CStr(intCntDates + 1))
+                    strAppDates(intCntDates) = tbTemp.Rows(intCnt)("Date" & (intCntDates + 1))
                 Next
                 strPestTSFile = tbTemp.Rows(intCnt)("Outfile")
                 RunPestApp(strPrecipTable, strPrecipFile, dblAppRate, intAppMeth, _

@@ -103,9 +103,9 @@ Public Class frmMain
         Dim drChem() As DataRow
         Dim strMetFile, strTSFile, strInpFile, strApplicationFolder, strWeatherFolder As String
         Dim procSWMM As New Process
-        Dim dblThresh As Double = 5
-        Dim dbl25yrET As Double = 27.2
-        Dim intFirstYear As Integer = 1961
+        Dim dblTS As Double = 5
+        Dim dblArea As Double = 27.2
+        Dim intStartYr As Integer = 1961
 
         ' Every index below must be a valid list selection. If the chemical lookup matches no row,
         ' drChem(0) throws and the handler below shows the message.
@@ -185,9 +185,9 @@ Public Class frmMain
 
                 'Generate the export files
                 cnTemp.Open()
-                ' These threshold, ET and first-year values are fixed here for every scenario.
+                ' Time step (minutes), area (ha) and start year are fixed here for every scenario.
                 If Not GenFiles(cnTemp, txtSuffix.Text,
-                 dblThresh, dbl25yrET, intFirstYear, strTSFile, txtOutputFolder.Text) Then
+                 dblTS, dblArea, intStartYr, strTSFile, txtOutputFolder.Text) Then
                     ' GenFiles has shown its error; the run stops before AGRO and "DONE!".
                     cnTemp.Close()
                     Exit Sub
@@ -294,7 +294,7 @@ Public Class frmMain
     ''' Clearing the list also clears its selection, so a new scenario must be chosen before
     ''' running.
     ''' </summary>
-    Public Sub RefreshSecnarioList()
+    Public Sub RefreshScenarioList()
         Dim i As Integer
         'Add new scenario to the scenario list
         Dim cmdTemp As New OdbcCommand("SELECT * FROM tblScenarios ORDER BY ScenarioID", cnApp)

@@ -69,7 +69,7 @@ Public Class frmScenarioEdit
     Private Sub frmAppExtentsEdit_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         ' The main form's list is refreshed because scenarios may have been added or deleted here.
-        frmMain.RefreshSecnarioList()
+        frmMain.RefreshScenarioList()
 
     End Sub
 
@@ -109,24 +109,24 @@ Public Class frmScenarioEdit
 
                 ' Scenarios are found by name, so names are treated as unique, and the first match
                 ' is used.
-                Dim drWait() As DataRow = tbScenarios.Select("ScenarioName = '" & Replace(lstScenarios.SelectedItem, "'", "''") & "'")
+                Dim drTemp() As DataRow = tbScenarios.Select("ScenarioName = '" & Replace(lstScenarios.SelectedItem, "'", "''") & "'")
                 Dim strFile, strDir As String
 
-                strFile = FileName(drWait(0)("ScenarioFile"), False)
+                strFile = FileName(drTemp(0)("ScenarioFile"), False)
                 txtScenarioFile.Text = strFile
 
                 ' Removes the file name and one separator character from the end of the stored
                 ' path. A 10-character path ending in a 5-character name keeps its first 4
                 ' characters.
-                strDir = Strings.Left(drWait(0)("ScenarioFile"), Len(drWait(0)("ScenarioFile")) - (Len(strFile) + 1))
+                strDir = Strings.Left(drTemp(0)("ScenarioFile"), Len(drTemp(0)("ScenarioFile")) - (Len(strFile) + 1))
                 txtScenarioLocation.Text = strDir
 
-                strScenarioName = drWait(0)("ScenarioName")
-                intScenarioID = drWait(0)("ScenarioID")
-                intIsCA = drWait(0)("Is_CA")
-                intIsDefault = drWait(0)("Is_Default")
+                strScenarioName = drTemp(0)("ScenarioName")
+                intScenarioID = drTemp(0)("ScenarioID")
+                intIsCA = drTemp(0)("Is_CA")
+                intIsDefault = drTemp(0)("Is_Default")
 
-                If drWait(0)("Scenario_Created") = 1 Then
+                If drTemp(0)("Scenario_Created") = 1 Then
                     chkScenario_Created.Checked = True
                 Else
                     chkScenario_Created.Checked = False
@@ -141,17 +141,17 @@ Public Class frmScenarioEdit
 
                 ' Irrigation codes: 1 means with overspray, 2 means without overspray, and any
                 ' other value means no irrigation. Saving writes 3 for no irrigation.
-                If drWait(0)("Irrigation") = 1 Then
+                If drTemp(0)("Irrigation") = 1 Then
                     radIrrOv.Checked = True
-                ElseIf drWait(0)("Irrigation") = 2 Then
+                ElseIf drTemp(0)("Irrigation") = 2 Then
                     radIrr.Checked = True
                 Else
                     radNoIrr.Checked = True
                 End If
 
-                cboFPOut.SelectedItem = drWait(0)("FP_Out")
-                cboGWUp.SelectedItem = drWait(0)("GD_Up")
-                cboGWSurf.SelectedItem = drWait(0)("GD_Surface")
+                cboFPOut.SelectedItem = drTemp(0)("FP_Out")
+                cboGWUp.SelectedItem = drTemp(0)("GD_Up")
+                cboGWSurf.SelectedItem = drTemp(0)("GD_Surface")
 
                 EnableButtons(True)
 
@@ -216,13 +216,13 @@ Public Class frmScenarioEdit
             If bolIsLoaded And bolUseSiteLoaded Then
 
                 ' No ValueMember is set, so SelectedValue is the bound DataRowView itself.
-                Dim drvWait As DataRowView = lstUseSite.SelectedValue
-                Dim strWait As String
+                Dim drvTemp As DataRowView = lstUseSite.SelectedValue
+                Dim strTemp As String
 
-                strWait = drvWait.Item("UseSite")
-                strParentScenario = drvWait.Item("ParentScenario")
+                strTemp = drvTemp.Item("UseSite")
+                strParentScenario = drvTemp.Item("ParentScenario")
 
-                If strWait = "LN" Then
+                If strTemp = "LN" Then
                     lblHousehold_Frac.Text = "(Lawn/Garden Applications)"
 
                 Else
@@ -294,7 +294,7 @@ Public Class frmScenarioEdit
 
     Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click
 
-        Dim strWait As String
+        Dim strTemp As String
         Dim intIrr As Integer
 
         Try
@@ -312,15 +312,15 @@ Public Class frmScenarioEdit
 
             ' Scenario_Created is reset, since the saved settings no longer match any file already
             ' written.
-            strWait = "UPDATE tblScenarios SET Irrigation = " & intIrr & ", Scenario_Created = 0 WHERE ScenarioID = " & intScenarioID & ";"
-            cmd = New OdbcCommand(strWait, frmMain.cnApp)
+            strTemp = "UPDATE tblScenarios SET Irrigation = " & intIrr & ", Scenario_Created = 0 WHERE ScenarioID = " & intScenarioID & ";"
+            cmd = New OdbcCommand(strTemp, frmMain.cnApp)
             cmd.CommandTimeout = 30
             cmd.ExecuteNonQuery()
 
             ' ODBC binds ? markers by position; the parameter names are ignored, so the Add order
             ' must follow the SQL.
-            strWait = "UPDATE tblScenarios SET FP_Out = ?, GD_Up = ?, GD_Surface = ? WHERE ScenarioID = " & intScenarioID & ";"
-            cmd = New OdbcCommand(strWait, frmMain.cnApp)
+            strTemp = "UPDATE tblScenarios SET FP_Out = ?, GD_Up = ?, GD_Surface = ? WHERE ScenarioID = " & intScenarioID & ";"
+            cmd = New OdbcCommand(strTemp, frmMain.cnApp)
             cmd.Parameters.AddWithValue("@FP_Out", cboFPOut.Text)
             cmd.Parameters.AddWithValue("@GD_Up", cboGWUp.Text)
             cmd.Parameters.AddWithValue("@GD_Surface", cboGWSurf.Text)
@@ -427,9 +427,9 @@ Public Class frmScenarioEdit
             ' file is placed in the same folder as the source scenario's file.
             Dim strScenarioFileNew As String = Replace(Trim(strNewScenario), " ", "") & ".inp"
 
-            Dim drWait() As DataRow = tbScenarios.Select("ScenarioName = '" & Replace(lstScenarios.SelectedItem, "'", "''") & "'")
+            Dim drTemp() As DataRow = tbScenarios.Select("ScenarioName = '" & Replace(lstScenarios.SelectedItem, "'", "''") & "'")
 
-            Dim strFilePath As String = FileDir(drWait(0)("ScenarioFile"))
+            Dim strFilePath As String = FileDir(drTemp(0)("ScenarioFile"))
             Dim strFileNew As String = strFilePath & "\" & strScenarioFileNew
 
             ' Scenarios are found by name, and the copy must not overwrite another scenario's file.
@@ -442,7 +442,7 @@ Public Class frmScenarioEdit
                 Exit Sub
             End If
 
-            FileCopy(drWait(0)("ScenarioFile"), strFileNew)
+            FileCopy(drTemp(0)("ScenarioFile"), strFileNew)
 
             ' Copies always start with Scenario_Created 0 and Is_Default 0, so they can be edited
             ' and deleted.
@@ -452,15 +452,15 @@ Public Class frmScenarioEdit
             cmd = New OdbcCommand(strSQL, frmMain.cnApp)
             cmd.Parameters.AddWithValue("@ScenarioName", strNewScenario)
             cmd.Parameters.AddWithValue("@ScenarioFile", strFileNew)
-            cmd.Parameters.AddWithValue("@WeatherFolder", drWait(0)("WeatherFolder"))
-            cmd.Parameters.AddWithValue("@DailyMetFile", drWait(0)("DailyMetFile"))
-            cmd.Parameters.AddWithValue("@HourlyPrecipTable", drWait(0)("HourlyPrecipTable"))
-            cmd.Parameters.AddWithValue("@SedimentTSTable", drWait(0)("SedimentTSTable"))
-            cmd.Parameters.AddWithValue("@Is_CA", drWait(0)("Is_CA"))
-            cmd.Parameters.AddWithValue("@Irrigation", drWait(0)("Irrigation"))
-            cmd.Parameters.AddWithValue("@FP_Out", drWait(0)("FP_Out"))
-            cmd.Parameters.AddWithValue("@GD_Up", drWait(0)("GD_Up"))
-            cmd.Parameters.AddWithValue("@GD_Surface", drWait(0)("GD_Surface"))
+            cmd.Parameters.AddWithValue("@WeatherFolder", drTemp(0)("WeatherFolder"))
+            cmd.Parameters.AddWithValue("@DailyMetFile", drTemp(0)("DailyMetFile"))
+            cmd.Parameters.AddWithValue("@HourlyPrecipTable", drTemp(0)("HourlyPrecipTable"))
+            cmd.Parameters.AddWithValue("@SedimentTSTable", drTemp(0)("SedimentTSTable"))
+            cmd.Parameters.AddWithValue("@Is_CA", drTemp(0)("Is_CA"))
+            cmd.Parameters.AddWithValue("@Irrigation", drTemp(0)("Irrigation"))
+            cmd.Parameters.AddWithValue("@FP_Out", drTemp(0)("FP_Out"))
+            cmd.Parameters.AddWithValue("@GD_Up", drTemp(0)("GD_Up"))
+            cmd.Parameters.AddWithValue("@GD_Surface", drTemp(0)("GD_Surface"))
             cmd.CommandTimeout = 30
             cmd.ExecuteNonQuery()
 
@@ -552,51 +552,51 @@ Public Class frmScenarioEdit
             Dim drv As DataRowView = lstUseSite.SelectedValue
             strParentScenario = drv.Item("ParentScenario")
 
-            Dim cmdWait As OdbcCommand
-            Dim adpWait As OdbcDataAdapter
+            Dim cmdTemp As OdbcCommand
+            Dim adpTemp As OdbcDataAdapter
 
-            cmdWait = New OdbcCommand("SELECT * FROM tblScenarioSurfAreaTreated;", frmMain.cnApp)
-            cmdWait.CommandTimeout = 30
-            adpWait = New OdbcDataAdapter
-            adpWait.SelectCommand = cmdWait
+            cmdTemp = New OdbcCommand("SELECT * FROM tblScenarioSurfAreaTreated;", frmMain.cnApp)
+            cmdTemp.CommandTimeout = 30
+            adpTemp = New OdbcDataAdapter
+            adpTemp.SelectCommand = cmdTemp
             Dim tbSurfArea As New DataTable
-            adpWait.Fill(tbSurfArea)
+            adpTemp.Fill(tbSurfArea)
 
-            cmdWait = New OdbcCommand("SELECT * FROM tblScenarioAppExtents;", frmMain.cnApp)
-            cmdWait.CommandTimeout = 30
-            adpWait = New OdbcDataAdapter
-            adpWait.SelectCommand = cmdWait
+            cmdTemp = New OdbcCommand("SELECT * FROM tblScenarioAppExtents;", frmMain.cnApp)
+            cmdTemp.CommandTimeout = 30
+            adpTemp = New OdbcDataAdapter
+            adpTemp.SelectCommand = cmdTemp
             Dim tbAppExt As New DataTable
-            adpWait.Fill(tbAppExt)
+            adpTemp.Fill(tbAppExt)
 
-            cmdWait = New OdbcCommand("SELECT * FROM tblFP_OutData WHERE FP_Out = ?;", frmMain.cnApp)
-            cmdWait.Parameters.AddWithValue("@FP_Out", cboFPOut.Text)
+            cmdTemp = New OdbcCommand("SELECT * FROM tblFP_OutData WHERE FP_Out = ?;", frmMain.cnApp)
+            cmdTemp.Parameters.AddWithValue("@FP_Out", cboFPOut.Text)
             Dim tbFP As New DataTable
-            cmdWait.CommandTimeout = 30
-            adpWait = New OdbcDataAdapter
-            adpWait.SelectCommand = cmdWait
-            adpWait.Fill(tbFP)
+            cmdTemp.CommandTimeout = 30
+            adpTemp = New OdbcDataAdapter
+            adpTemp.SelectCommand = cmdTemp
+            adpTemp.Fill(tbFP)
 
-            cmdWait = New OdbcCommand("SELECT * FROM tblGD_Param WHERE GD_Up = ? AND GD_Surface = ?;", frmMain.cnApp)
-            cmdWait.Parameters.AddWithValue("@GD_Up", cboGWUp.Text)
-            cmdWait.Parameters.AddWithValue("@GD_Surface", cboGWSurf.Text)
-            cmdWait.CommandTimeout = 30
-            adpWait = New OdbcDataAdapter
+            cmdTemp = New OdbcCommand("SELECT * FROM tblGD_Param WHERE GD_Up = ? AND GD_Surface = ?;", frmMain.cnApp)
+            cmdTemp.Parameters.AddWithValue("@GD_Up", cboGWUp.Text)
+            cmdTemp.Parameters.AddWithValue("@GD_Surface", cboGWSurf.Text)
+            cmdTemp.CommandTimeout = 30
+            adpTemp = New OdbcDataAdapter
             Dim tbGWParam As New DataTable
-            adpWait.SelectCommand = cmdWait
-            adpWait.Fill(tbGWParam)
+            adpTemp.SelectCommand = cmdTemp
+            adpTemp.Fill(tbGWParam)
 
             ' Irrigation comes from the saved scenario row, not from the radio buttons. The
             ' perimeter and garage door options above, however, come from the current combo box
             ' text.
-            Dim drWait() As DataRow = tbScenarios.Select("ScenarioID = " & intScenarioID)
-            Dim intIrr As Integer = drWait(0)("Irrigation")
-            cmdWait = New OdbcCommand("SELECT * FROM tblLandscapeRaingage WHERE IrrigationType = " & intIrr & ";", frmMain.cnApp)
-            cmdWait.CommandTimeout = 30
-            adpWait = New OdbcDataAdapter
-            adpWait.SelectCommand = cmdWait
+            Dim drTemp() As DataRow = tbScenarios.Select("ScenarioID = " & intScenarioID)
+            Dim intIrr As Integer = drTemp(0)("Irrigation")
+            cmdTemp = New OdbcCommand("SELECT * FROM tblLandscapeRaingage WHERE IrrigationType = " & intIrr & ";", frmMain.cnApp)
+            cmdTemp.CommandTimeout = 30
+            adpTemp = New OdbcDataAdapter
+            adpTemp.SelectCommand = cmdTemp
             Dim tbRaingage As New DataTable
-            adpWait.Fill(tbRaingage)
+            adpTemp.Fill(tbRaingage)
 
             ' The new file is written to a _tmp.inp copy first. The original is only deleted and
             ' replaced once the whole file has been written. If the write fails, the original
@@ -609,8 +609,8 @@ Public Class frmScenarioEdit
             Dim i As Integer
             Dim j As Integer = 0
             Dim intspot As Integer
-            Dim strWaitSplit() As String
-            Dim strWait, strWait2 As String
+            Dim strTempSplit() As String
+            Dim strTemp, strTemp2 As String
             Dim strAppName As String
             Dim strApp As String
             Dim strUseSite As String
@@ -622,10 +622,10 @@ Public Class frmScenarioEdit
             Dim dblAlwaysTrt As Double
             Dim dblSomeTrt As Double
 
-            Dim dblFP_Out As Double
+            Dim dblAppExtentSome As Double
             Dim dblAppCheck As Double
 
-            Dim drWaitAppExt() As DataRow
+            Dim drTempAppExt() As DataRow
 
             ' The StreamWriter opens the temp file and overwrites anything already in it.
             Using writer As New System.IO.StreamWriter(strFileNew)
@@ -644,37 +644,37 @@ Public Class frmScenarioEdit
                 ' this area under the stored irrigation type, and the third non-blank token is
                 ' kept.
                 While strLines(j) <> "[SUBAREAS]" And strLines(j) <> ""
-                    strWait = strLines(j)
-                    strWaitSplit = strWait.Split(" ")
-                    strLandscapeArea = strWaitSplit(0)
-                    drWaitAppExt = tbRaingage.Select("LandscapeArea = '" & strLandscapeArea & "'")
-                    strWaitSplit(0) = StringLeft(strWaitSplit(0), 17)
+                    strTemp = strLines(j)
+                    strTempSplit = strTemp.Split(" ")
+                    strLandscapeArea = strTempSplit(0)
+                    drTempAppExt = tbRaingage.Select("LandscapeArea = '" & strLandscapeArea & "'")
+                    strTempSplit(0) = StringLeft(strTempSplit(0), 17)
                     i = 1
                     ' Split(" ") turns each run of spaces into empty strings, so the loop skips
                     ' ahead to the next real token.
-                    While strWaitSplit(i) = ""
+                    While strTempSplit(i) = ""
                         i += 1
                     End While
-                    strWaitSplit(i) = StringLeft(Trim(drWaitAppExt(0)("Raingage")), 17)
+                    strTempSplit(i) = StringLeft(Trim(drTempAppExt(0)("Raingage")), 17)
                     i += 1
-                    While strWaitSplit(i) = ""
+                    While strTempSplit(i) = ""
                         i += 1
                     End While
-                    strWaitSplit(i) = StringLeft(Trim(strWaitSplit(i)), 17)
+                    strTempSplit(i) = StringLeft(Trim(strTempSplit(i)), 17)
                     intspot = i
-                    strWait2 = ""
+                    strTemp2 = ""
                     ' Tokens are joined with no separator, so the column layout depends on what
                     ' StringLeft returns for widths 17 and 9.
-                    For i = 0 To strWaitSplit.Length - 1
-                        If strWaitSplit(i) <> "" Then
+                    For i = 0 To strTempSplit.Length - 1
+                        If strTempSplit(i) <> "" Then
                             If i <= intspot Then
-                                strWait2 = strWait2 & strWaitSplit(i)
+                                strTemp2 = strTemp2 & strTempSplit(i)
                             Else
-                                strWait2 = strWait2 & StringLeft(Trim(strWaitSplit(i)), 9)
+                                strTemp2 = strTemp2 & StringLeft(Trim(strTempSplit(i)), 9)
                             End If
                         End If
                     Next
-                    writer.WriteLine(strWait2)
+                    writer.WriteLine(strTemp2)
                     j += 1
                 End While
                 intspot = j
@@ -690,26 +690,26 @@ Public Class frmScenarioEdit
                 Next
 
                 While strLines(j) <> "[LOADINGS]" And strLines(j) <> ""
-                    strWait = strLines(j)
-                    strWaitSplit = strWait.Split(" ")
-                    strLandscapeArea = strWaitSplit(0)
+                    strTemp = strLines(j)
+                    strTempSplit = strTemp.Split(" ")
+                    strLandscapeArea = strTempSplit(0)
                     ' Keeps everything from the first underscore on, e.g. "X_DW_GW" becomes
                     ' "_DW_GW". A name with no underscore makes Mid throw, and the outer handler
                     ' reports it.
                     strAppName = Mid(strLandscapeArea, InStr(strLandscapeArea, "_"))
                     i = 1
-                    While strWaitSplit(i) = ""
+                    While strTempSplit(i) = ""
                         i += 1
                     End While
-                    strApp = strWaitSplit(i)
+                    strApp = strTempSplit(i)
                     strLandscapeArea = StringLeft(strLandscapeArea, 16)
                     strApp = StringLeft(strApp, 16)
 
-                    drWaitAppExt = tbSurfArea.Select("ParentScenario = '" & strParentScenario & "' AND LandscapeArea = '" & strAppName & "'")
-                    strUseSite = drWaitAppExt(0)("UseSite")
-                    dblNeverTrt = drWaitAppExt(0)("NeverAreaTreated_Frac")
-                    dblAlwaysTrt = drWaitAppExt(0)("AlwaysAreaTreated_Frac")
-                    dblSomeTrt = drWaitAppExt(0)("SomeAreaTreated_Frac")
+                    drTempAppExt = tbSurfArea.Select("ParentScenario = '" & strParentScenario & "' AND LandscapeArea = '" & strAppName & "'")
+                    strUseSite = drTempAppExt(0)("UseSite")
+                    dblNeverTrt = drTempAppExt(0)("NeverAreaTreated_Frac")
+                    dblAlwaysTrt = drTempAppExt(0)("AlwaysAreaTreated_Frac")
+                    dblSomeTrt = drTempAppExt(0)("SomeAreaTreated_Frac")
 
                     ' For foundation perimeter areas, the always-treated fraction comes from the
                     ' chosen perimeter option instead of tblScenarioSurfAreaTreated. _DW_GW uses
@@ -723,8 +723,8 @@ Public Class frmScenarioEdit
                                 dblSomeTrt = dblAlwaysTrt
                             End If
                         Else
-                            drWaitAppExt = tbFP.Select("LandscapeArea = '" & strAppName & "'")
-                            dblAlwaysTrt = drWaitAppExt(0)("FP_Out_Frac")
+                            drTempAppExt = tbFP.Select("LandscapeArea = '" & strAppName & "'")
+                            dblAlwaysTrt = drTempAppExt(0)("FP_Out_Frac")
                             If dblSomeTrt > 0 Then
                                 dblSomeTrt = dblAlwaysTrt
                             End If
@@ -735,10 +735,10 @@ Public Class frmScenarioEdit
                     If StrComp(strUseSite, "None") <> 0 Then
                         ' Extent rows are matched by scenario name and use site, not by
                         ' ScenarioID.
-                        drWaitAppExt = tbAppExt.Select("ScenarioName = '" & Replace(strScenarioName, "'", "''") & "' AND UseSite = '" & strUseSite & "'")
-                        dblAppFrac = drWaitAppExt(0)("Household_Frac")
-                        dblAppExtent = drWaitAppExt(0)("UseSite_TreatedFracAlwy")
-                        dblFP_Out = drWaitAppExt(0)("UseSite_TreatedFracSome")
+                        drTempAppExt = tbAppExt.Select("ScenarioName = '" & Replace(strScenarioName, "'", "''") & "' AND UseSite = '" & strUseSite & "'")
+                        dblAppFrac = drTempAppExt(0)("Household_Frac")
+                        dblAppExtent = drTempAppExt(0)("UseSite_TreatedFracAlwy")
+                        dblAppExtentSome = drTempAppExt(0)("UseSite_TreatedFracSome")
 
                     End If
 
@@ -754,10 +754,10 @@ Public Class frmScenarioEdit
                             ' SomeAreaTreated_Frac 0.5, this gives 100 * (1 - 0.5 * (0.24 + 0.10))
                             ' = 83.0. The Some line gives 5.0 and the Always line gives 12.0, so
                             ' the three lines for one area add up to 100.
-                            dblAppCheck = 100 * (1 - dblAppFrac * (dblAppExtent * dblAlwaysTrt + dblFP_Out * dblSomeTrt))
+                            dblAppCheck = 100 * (1 - dblAppFrac * (dblAppExtent * dblAlwaysTrt + dblAppExtentSome * dblSomeTrt))
 
                         ElseIf InStr(strApp, "Some") <> 0 Then
-                            dblAppCheck = 100 * (dblAppFrac * (dblFP_Out * dblSomeTrt))
+                            dblAppCheck = 100 * (dblAppFrac * (dblAppExtentSome * dblSomeTrt))
 
                         ElseIf InStr(strApp, "Always") <> 0 Then
                             dblAppCheck = 100 * (dblAppFrac * (dblAppExtent * dblAlwaysTrt))
@@ -786,9 +786,9 @@ Public Class frmScenarioEdit
             File.Move(strFileNew, txtScenarioLocation.Text & "\" & txtScenarioFile.Text)
 
             ' The created flag is set only after the new file has been moved into place.
-            cmdWait = New OdbcCommand("UPDATE tblScenarios SET Scenario_Created = 1 WHERE ScenarioID = " & intScenarioID & ";", frmMain.cnApp)
-            cmdWait.CommandTimeout = 30
-            cmdWait.ExecuteNonQuery()
+            cmdTemp = New OdbcCommand("UPDATE tblScenarios SET Scenario_Created = 1 WHERE ScenarioID = " & intScenarioID & ";", frmMain.cnApp)
+            cmdTemp.CommandTimeout = 30
+            cmdTemp.ExecuteNonQuery()
 
             UpdateLists()
 
