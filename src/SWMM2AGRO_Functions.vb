@@ -37,7 +37,6 @@ Module SWMM2AGRO_Functions
         End Try
     End Function
     Public Sub ImportSWMM_File(ByVal strTextFilePath As String, ByVal strDatabase As String, ByRef cn As OleDbConnection, ByVal valHeadLines As Integer, ByVal strSuffix As String)
-        Dim strTmp As String = ""
         Dim strSQL As String
         Try
             'copy only values from specified time to end of file to new file
@@ -577,7 +576,6 @@ Module SWMM2AGRO_Functions
     End Sub
     Public Sub UpdateInpWashoff(ByVal strFile As String, ByVal pRow As DataRow)
         Dim sSplit() As String
-        Dim strTmp As String
         Dim cmd As Odbc.OdbcCommand
         Dim da As Odbc.OdbcDataAdapter
         Dim dt As DataTable

@@ -161,7 +161,6 @@ Public Class frmAppScenarioEdit
         Dim strAppNameBase As String
         Dim strWorkDir As String
         Dim strSQL As String
-        Dim intCnt As Integer
         Dim strOutfile As String
 
         Try
@@ -505,11 +504,9 @@ Public Class frmAppScenarioEdit
     ''' </summary>
     Private Sub cmdCreateTS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCreateTS.Click
 
-        Dim cnVars As OdbcConnection
         Dim adp As OdbcDataAdapter
         Dim cmd As OdbcCommand
         Dim intCnt As Integer
-        Dim strUseSite As String
         Dim dblAppRate As Double
         Dim intAppMeth As Integer
         Dim intAppHr As Integer
@@ -523,11 +520,9 @@ Public Class frmAppScenarioEdit
         Dim strPrecipFile As String
         Dim strScenario As String
 
-        Dim strSQL As String
-        Dim drsScens(), drsApps() As DataRow
+        Dim drsScens() As DataRow
         Dim tbTemp As DataTable
         Dim strTemp As String
-        Dim strAppPath As String
 
         Me.Cursor = Cursors.WaitCursor
         Try
